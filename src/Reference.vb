@@ -1,0 +1,1739 @@
+Option Strict On
+Option Explicit On
+
+Imports System
+Imports System.ComponentModel
+Imports System.Diagnostics
+Imports System.Web.Services
+Imports System.Web.Services.Protocols
+Imports System.Xml.Serialization
+
+
+''' <summary>
+''' XmlSerializer maps this class by its public read/write properties. It writes elements in
+''' declaration order, and it needs a public parameterless constructor. Every class here relies
+''' on the implicit constructor, so adding one with parameters also requires an explicit empty
+''' one. The XmlType namespace must equal the service's namespace. If it does not, elements are
+''' not recognised and every property keeps its default.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Actualizacion
+    
+    ''' <summary>
+    ''' Any value-type property whose element is absent in the reply keeps its default: 0, False
+    ''' or Date.MinValue. Those defaults cannot be told apart from values the service really
+    ''' sent.
+    ''' </summary>
+    Private nombreField As String
+    
+    Private mD5Field As String
+    
+    ''' <summary>
+    ''' A missing element reads as False, so an update whose flag was not sent counts as not
+    ''' critical.
+    ''' </summary>
+    Private criticoField As Boolean
+    
+    ''' <summary>
+    ''' String here, while Archivo.Tipo is Integer. The two same-named fields are not
+    ''' interchangeable on the wire.
+    ''' </summary>
+    Private tipoField As String
+    
+    Private rutaLocalField As String
+    
+    Private descargadoField As Boolean
+    
+    Private instaladoField As Boolean
+    
+    Private erroresField As Boolean
+    
+    Private descErroresField As String
+    
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    Public Property MD5() As String
+        Get
+            Return Me.mD5Field
+        End Get
+        Set
+            Me.mD5Field = value
+        End Set
+    End Property
+    
+    Public Property Critico() As Boolean
+        Get
+            Return Me.criticoField
+        End Get
+        Set
+            Me.criticoField = value
+        End Set
+    End Property
+    
+    Public Property Tipo() As String
+        Get
+            Return Me.tipoField
+        End Get
+        Set
+            Me.tipoField = value
+        End Set
+    End Property
+    
+    Public Property RutaLocal() As String
+        Get
+            Return Me.rutaLocalField
+        End Get
+        Set
+            Me.rutaLocalField = value
+        End Set
+    End Property
+    
+    Public Property Descargado() As Boolean
+        Get
+            Return Me.descargadoField
+        End Get
+        Set
+            Me.descargadoField = value
+        End Set
+    End Property
+    
+    Public Property Instalado() As Boolean
+        Get
+            Return Me.instaladoField
+        End Get
+        Set
+            Me.instaladoField = value
+        End Set
+    End Property
+    
+    Public Property Errores() As Boolean
+        Get
+            Return Me.erroresField
+        End Get
+        Set
+            Me.erroresField = value
+        End Set
+    End Property
+    
+    Public Property DescErrores() As String
+        Get
+            Return Me.descErroresField
+        End Get
+        Set
+            Me.descErroresField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Archivo
+    
+    ''' <summary>
+    ''' Integer, unlike the String Tipo of Actualizacion. A non-numeric value in the reply makes
+    ''' deserialization throw instead of loading.
+    ''' </summary>
+    Private tipoField As Integer
+    
+    Private nombreField As String
+    
+    Private criticaField As Boolean
+    
+    Private mD5Field As String
+    
+    Public Property Tipo() As Integer
+        Get
+            Return Me.tipoField
+        End Get
+        Set
+            Me.tipoField = value
+        End Set
+    End Property
+    
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    Public Property Critica() As Boolean
+        Get
+            Return Me.criticaField
+        End Get
+        Set
+            Me.criticaField = value
+        End Set
+    End Property
+    
+    Public Property MD5() As String
+        Get
+            Return Me.mD5Field
+        End Get
+        Set
+            Me.mD5Field = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A wrapper around one array. Its XML is an Archivos element that holds one Archivo element
+''' per entry.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Actualizaciones
+    
+    ''' <summary>
+    ''' Arrives as Nothing when the Archivos element is absent, and as an empty array when the
+    ''' element is present with no items.
+    ''' </summary>
+    Private archivosField() As Archivo
+    
+    Public Property Archivos() As Archivo()
+        Get
+            Return Me.archivosField
+        End Get
+        Set
+            Me.archivosField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Connection data as the service returns it. Properties that are not sent stay Nothing or 0.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Conexiones
+    
+    ''' <summary>
+    ''' A missing ID reads as 0, which is indistinguishable from an ID of 0 sent by the service.
+    ''' </summary>
+    Private idField As Integer
+    
+    Private nombreField As String
+    
+    Private serverField As String
+    
+    Private baseDatosField As String
+    
+    Private usuarioField As String
+    
+    Private passwordField As String
+    
+    Private tipoField As String
+    
+    Public Property ID() As Integer
+        Get
+            Return Me.idField
+        End Get
+        Set
+            Me.idField = value
+        End Set
+    End Property
+    
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    Public Property Server() As String
+        Get
+            Return Me.serverField
+        End Get
+        Set
+            Me.serverField = value
+        End Set
+    End Property
+    
+    Public Property BaseDatos() As String
+        Get
+            Return Me.baseDatosField
+        End Get
+        Set
+            Me.baseDatosField = value
+        End Set
+    End Property
+    
+    Public Property Usuario() As String
+        Get
+            Return Me.usuarioField
+        End Get
+        Set
+            Me.usuarioField = value
+        End Set
+    End Property
+    
+    Public Property Password() As String
+        Get
+            Return Me.passwordField
+        End Get
+        Set
+            Me.passwordField = value
+        End Set
+    End Property
+    
+    Public Property Tipo() As String
+        Get
+            Return Me.tipoField
+        End Get
+        Set
+            Me.tipoField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' The shown code gives Dato1, Dato2 and Dato3 no meaning beyond being strings that travel
+''' alongside Imagen.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Dato
+    
+    Private dato1Field As String
+    
+    Private dato2Field As String
+    
+    Private dato3Field As String
+    
+    Private imagenField() As Byte
+    
+    Public Property Dato1() As String
+        Get
+            Return Me.dato1Field
+        End Get
+        Set
+            Me.dato1Field = value
+        End Set
+    End Property
+    
+    Public Property Dato2() As String
+        Get
+            Return Me.dato2Field
+        End Get
+        Set
+            Me.dato2Field = value
+        End Set
+    End Property
+    
+    Public Property Dato3() As String
+        Get
+            Return Me.dato3Field
+        End Get
+        Set
+            Me.dato3Field = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' The bytes travel as base64 text, which is a third larger than the raw data. For example,
+    ''' 30,000 bytes become 40,000 characters. A Nothing array is left out of the XML and
+    ''' arrives as Nothing.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
+    Public Property Imagen() As Byte()
+        Get
+            Return Me.imagenField
+        End Get
+        Set
+            Me.imagenField = value
+        End Set
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class TipoPermisoEspecial
+    
+    Private idField As Integer
+    
+    Private descripcionField As String
+    
+    Private moduloField As String
+    
+    Public Property ID() As Integer
+        Get
+            Return Me.idField
+        End Get
+        Set
+            Me.idField = value
+        End Set
+    End Property
+    
+    Public Property Descripcion() As String
+        Get
+            Return Me.descripcionField
+        End Get
+        Set
+            Me.descripcionField = value
+        End Set
+    End Property
+    
+    Public Property Modulo() As String
+        Get
+            Return Me.moduloField
+        End Get
+        Set
+            Me.moduloField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Id is spelled in mixed case here but in capitals in TipoPermisoEspecial. Element names
+''' follow the property names exactly, so the two spellings are different elements.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class TipoPermiso
+    
+    Private idField As Integer
+    
+    Private descripcionField As String
+    
+    Private valorField As Boolean
+    
+    Public Property Id() As Integer
+        Get
+            Return Me.idField
+        End Get
+        Set
+            Me.idField = value
+        End Set
+    End Property
+    
+    Public Property Descripcion() As String
+        Get
+            Return Me.descripcionField
+        End Get
+        Set
+            Me.descripcionField = value
+        End Set
+    End Property
+    
+    Public Property Valor() As Boolean
+        Get
+            Return Me.valorField
+        End Get
+        Set
+            Me.valorField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Groups the TipoPermiso entries for one Modulo and Usuario pair. Only Permisos has a rule on
+''' Nothing items.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class PermisosEspeciales
+    
+    Private moduloField As String
+    
+    Private usuarioField As String
+    
+    Private permisosField() As TipoPermiso
+    
+    Public Property Modulo() As String
+        Get
+            Return Me.moduloField
+        End Get
+        Set
+            Me.moduloField = value
+        End Set
+    End Property
+    
+    Public Property Usuario() As String
+        Get
+            Return Me.usuarioField
+        End Get
+        Set
+            Me.usuarioField = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Because IsNullable is False, a Nothing entry is written as no element at all. The
+    ''' receiver then gets a shorter array, and every later entry shifts down by one. For
+    ''' example, three entries with the middle one Nothing arrive as two.
+    ''' </summary>
+    <System.Xml.Serialization.XmlArrayItemAttribute(IsNullable:=false)>  _
+    Public Property Permisos() As TipoPermiso()
+        Get
+            Return Me.permisosField
+        End Get
+        Set
+            Me.permisosField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Every flag here is Integer, while Modulos exposes similarly named flags as Boolean. A reply
+''' with true or false text in these elements fails to parse.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Permiso
+    
+    Private llavePermisoField As Integer
+    
+    Private tipoPermisoField As Integer
+    
+    Private llaveObjetoField As Integer
+    
+    Private llaveModuloField As Integer
+    
+    Private nombreModuloField As String
+    
+    ''' <summary>
+    ''' Holds whatever integer the service sends. The shown code attaches no meaning to specific
+    ''' numbers.
+    ''' </summary>
+    Private permiteVerField As Integer
+    
+    Private permiteAgregarField As Integer
+    
+    Private permiteModificarField As Integer
+    
+    Private permiteConsultarField As Integer
+    
+    Private permiteEliminarField As Integer
+    
+    Public Property LlavePermiso() As Integer
+        Get
+            Return Me.llavePermisoField
+        End Get
+        Set
+            Me.llavePermisoField = value
+        End Set
+    End Property
+    
+    Public Property TipoPermiso() As Integer
+        Get
+            Return Me.tipoPermisoField
+        End Get
+        Set
+            Me.tipoPermisoField = value
+        End Set
+    End Property
+    
+    Public Property LlaveObjeto() As Integer
+        Get
+            Return Me.llaveObjetoField
+        End Get
+        Set
+            Me.llaveObjetoField = value
+        End Set
+    End Property
+    
+    Public Property LlaveModulo() As Integer
+        Get
+            Return Me.llaveModuloField
+        End Get
+        Set
+            Me.llaveModuloField = value
+        End Set
+    End Property
+    
+    Public Property NombreModulo() As String
+        Get
+            Return Me.nombreModuloField
+        End Get
+        Set
+            Me.nombreModuloField = value
+        End Set
+    End Property
+    
+    Public Property PermiteVer() As Integer
+        Get
+            Return Me.permiteVerField
+        End Get
+        Set
+            Me.permiteVerField = value
+        End Set
+    End Property
+    
+    Public Property PermiteAgregar() As Integer
+        Get
+            Return Me.permiteAgregarField
+        End Get
+        Set
+            Me.permiteAgregarField = value
+        End Set
+    End Property
+    
+    Public Property PermiteModificar() As Integer
+        Get
+            Return Me.permiteModificarField
+        End Get
+        Set
+            Me.permiteModificarField = value
+        End Set
+    End Property
+    
+    Public Property PermiteConsultar() As Integer
+        Get
+            Return Me.permiteConsultarField
+        End Get
+        Set
+            Me.permiteConsultarField = value
+        End Set
+    End Property
+    
+    Public Property PermiteEliminar() As Integer
+        Get
+            Return Me.permiteEliminarField
+        End Get
+        Set
+            Me.permiteEliminarField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Password and Foto travel with each user in the same reply as the other fields. Permisos
+''' nests a Permiso element per entry.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Usuario
+    
+    Private llaveUsuarioField As Integer
+    
+    Private usuario1Field As String
+    
+    Private passwordField As String
+    
+    Private nombreField As String
+    
+    Private appPatField As String
+    
+    Private appMatField As String
+    
+    Private rolField As Integer
+    
+    Private activoField As Boolean
+    
+    ''' <summary>
+    ''' A missing element leaves Date.MinValue rather than Nothing, because Date is a value
+    ''' type.
+    ''' </summary>
+    Private fechaAltaField As Date
+    
+    ''' <summary>
+    ''' Nothing when the service sends no Permisos element. Callers must check before looping.
+    ''' </summary>
+    Private permisosField() As Permiso
+    
+    Private correoField As String
+    
+    Private fotoField() As Byte
+    
+    Public Property LlaveUsuario() As Integer
+        Get
+            Return Me.llaveUsuarioField
+        End Get
+        Set
+            Me.llaveUsuarioField = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' The XML element stays named Usuario even though the property is Usuario1. Renaming the
+    ''' property is harmless to the wire format. Changing this element name breaks matching with
+    ''' the service, and the value then arrives as Nothing.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute("Usuario")>  _
+    Public Property Usuario1() As String
+        Get
+            Return Me.usuario1Field
+        End Get
+        Set
+            Me.usuario1Field = value
+        End Set
+    End Property
+    
+    Public Property Password() As String
+        Get
+            Return Me.passwordField
+        End Get
+        Set
+            Me.passwordField = value
+        End Set
+    End Property
+    
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    Public Property AppPat() As String
+        Get
+            Return Me.appPatField
+        End Get
+        Set
+            Me.appPatField = value
+        End Set
+    End Property
+    
+    Public Property AppMat() As String
+        Get
+            Return Me.appMatField
+        End Get
+        Set
+            Me.appMatField = value
+        End Set
+    End Property
+    
+    Public Property Rol() As Integer
+        Get
+            Return Me.rolField
+        End Get
+        Set
+            Me.rolField = value
+        End Set
+    End Property
+    
+    Public Property Activo() As Boolean
+        Get
+            Return Me.activoField
+        End Get
+        Set
+            Me.activoField = value
+        End Set
+    End Property
+    
+    Public Property FechaAlta() As Date
+        Get
+            Return Me.fechaAltaField
+        End Get
+        Set
+            Me.fechaAltaField = value
+        End Set
+    End Property
+    
+    Public Property Permisos() As Permiso()
+        Get
+            Return Me.permisosField
+        End Get
+        Set
+            Me.permisosField = value
+        End Set
+    End Property
+    
+    Public Property Correo() As String
+        Get
+            Return Me.correoField
+        End Get
+        Set
+            Me.correoField = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Sent as base64 like Dato.Imagen, so every Usuario in a list carries its photo's full
+    ''' encoded size in the reply.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
+    Public Property Foto() As Byte()
+        Get
+            Return Me.fotoField
+        End Get
+        Set
+            Me.fotoField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A role record. LlaveRol and Activo fall back to 0 and False when they are absent.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Rol
+    
+    Private llaveRolField As Integer
+    
+    Private nombreField As String
+    
+    Private descripcionField As String
+    
+    Private activoField As Boolean
+    
+    Public Property LlaveRol() As Integer
+        Get
+            Return Me.llaveRolField
+        End Get
+        Set
+            Me.llaveRolField = value
+        End Set
+    End Property
+    
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    Public Property Descripcion() As String
+        Get
+            Return Me.descripcionField
+        End Get
+        Set
+            Me.descripcionField = value
+        End Set
+    End Property
+    
+    Public Property Activo() As Boolean
+        Get
+            Return Me.activoField
+        End Get
+        Set
+            Me.activoField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' The widest type in this set. Adding, removing or reordering properties changes the element
+''' order written when a Modulos object is sent.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Modulos
+    
+    Private llaveModuloField As Integer
+    
+    Private nombreField As String
+    
+    Private imagenField As String
+    
+    Private imagenCargaField As String
+    
+    Private imagenBField() As Byte
+    
+    Private imagenCargaBField() As Byte
+    
+    Private segundosCargaField As Integer
+    
+    Private nombreDLLField As String
+    
+    Private datoDLLField As String
+    
+    ''' <summary>
+    ''' Kept as a raw Integer. The shown code does no colour conversion.
+    ''' </summary>
+    Private colorField As Integer
+    
+    Private colorLetrasField As Integer
+    
+    Private requiereSeguridadField As Boolean
+    
+    Private heredaColoresField As Boolean
+    
+    Private ordenField As Integer
+    
+    Private internoField As Boolean
+    
+    Private activoField As Boolean
+    
+    Private permiteAgregarField As Boolean
+    
+    Private permiteEditarField As Boolean
+    
+    Private permiteConsultarField As Boolean
+    
+    Private permiteEliminarField As Boolean
+    
+    ''' <summary>
+    ''' A missing element reads as 0, so a 0 here may mean the link was not sent.
+    ''' </summary>
+    Private idCnxField As Integer
+    
+    Private serverField As String
+    
+    Private baseDatosField As String
+    
+    Private userField As String
+    
+    Private passwordField As String
+    
+    Private tipoBDField As String
+    
+    Private tipoField As Integer
+    
+    Public Property LlaveModulo() As Integer
+        Get
+            Return Me.llaveModuloField
+        End Get
+        Set
+            Me.llaveModuloField = value
+        End Set
+    End Property
+    
+    Public Property Nombre() As String
+        Get
+            Return Me.nombreField
+        End Get
+        Set
+            Me.nombreField = value
+        End Set
+    End Property
+    
+    Public Property Imagen() As String
+        Get
+            Return Me.imagenField
+        End Get
+        Set
+            Me.imagenField = value
+        End Set
+    End Property
+    
+    Public Property ImagenCarga() As String
+        Get
+            Return Me.imagenCargaField
+        End Get
+        Set
+            Me.imagenCargaField = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Base64 on the wire. A Nothing value is omitted from the XML rather than sent as empty.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
+    Public Property ImagenB() As Byte()
+        Get
+            Return Me.imagenBField
+        End Get
+        Set
+            Me.imagenBField = value
+        End Set
+    End Property
+    
+    ''' <summary>
+    ''' Base64 on the wire, with the same Nothing handling as ImagenB.
+    ''' </summary>
+    <System.Xml.Serialization.XmlElementAttribute(DataType:="base64Binary")>  _
+    Public Property ImagenCargaB() As Byte()
+        Get
+            Return Me.imagenCargaBField
+        End Get
+        Set
+            Me.imagenCargaBField = value
+        End Set
+    End Property
+    
+    Public Property SegundosCarga() As Integer
+        Get
+            Return Me.segundosCargaField
+        End Get
+        Set
+            Me.segundosCargaField = value
+        End Set
+    End Property
+    
+    Public Property NombreDLL() As String
+        Get
+            Return Me.nombreDLLField
+        End Get
+        Set
+            Me.nombreDLLField = value
+        End Set
+    End Property
+    
+    Public Property DatoDLL() As String
+        Get
+            Return Me.datoDLLField
+        End Get
+        Set
+            Me.datoDLLField = value
+        End Set
+    End Property
+    
+    Public Property Color() As Integer
+        Get
+            Return Me.colorField
+        End Get
+        Set
+            Me.colorField = value
+        End Set
+    End Property
+    
+    Public Property ColorLetras() As Integer
+        Get
+            Return Me.colorLetrasField
+        End Get
+        Set
+            Me.colorLetrasField = value
+        End Set
+    End Property
+    
+    Public Property RequiereSeguridad() As Boolean
+        Get
+            Return Me.requiereSeguridadField
+        End Get
+        Set
+            Me.requiereSeguridadField = value
+        End Set
+    End Property
+    
+    Public Property HeredaColores() As Boolean
+        Get
+            Return Me.heredaColoresField
+        End Get
+        Set
+            Me.heredaColoresField = value
+        End Set
+    End Property
+    
+    Public Property Orden() As Integer
+        Get
+            Return Me.ordenField
+        End Get
+        Set
+            Me.ordenField = value
+        End Set
+    End Property
+    
+    Public Property Interno() As Boolean
+        Get
+            Return Me.internoField
+        End Get
+        Set
+            Me.internoField = value
+        End Set
+    End Property
+    
+    Public Property Activo() As Boolean
+        Get
+            Return Me.activoField
+        End Get
+        Set
+            Me.activoField = value
+        End Set
+    End Property
+    
+    Public Property PermiteAgregar() As Boolean
+        Get
+            Return Me.permiteAgregarField
+        End Get
+        Set
+            Me.permiteAgregarField = value
+        End Set
+    End Property
+    
+    Public Property PermiteEditar() As Boolean
+        Get
+            Return Me.permiteEditarField
+        End Get
+        Set
+            Me.permiteEditarField = value
+        End Set
+    End Property
+    
+    Public Property PermiteConsultar() As Boolean
+        Get
+            Return Me.permiteConsultarField
+        End Get
+        Set
+            Me.permiteConsultarField = value
+        End Set
+    End Property
+    
+    Public Property PermiteEliminar() As Boolean
+        Get
+            Return Me.permiteEliminarField
+        End Get
+        Set
+            Me.permiteEliminarField = value
+        End Set
+    End Property
+    
+    Public Property IdCnx() As Integer
+        Get
+            Return Me.idCnxField
+        End Get
+        Set
+            Me.idCnxField = value
+        End Set
+    End Property
+    
+    Public Property Server() As String
+        Get
+            Return Me.serverField
+        End Get
+        Set
+            Me.serverField = value
+        End Set
+    End Property
+    
+    Public Property BaseDatos() As String
+        Get
+            Return Me.baseDatosField
+        End Get
+        Set
+            Me.baseDatosField = value
+        End Set
+    End Property
+    
+    Public Property User() As String
+        Get
+            Return Me.userField
+        End Get
+        Set
+            Me.userField = value
+        End Set
+    End Property
+    
+    Public Property Password() As String
+        Get
+            Return Me.passwordField
+        End Get
+        Set
+            Me.passwordField = value
+        End Set
+    End Property
+    
+    Public Property TipoBD() As String
+        Get
+            Return Me.tipoBDField
+        End Get
+        Set
+            Me.tipoBDField = value
+        End Set
+    End Property
+    
+    Public Property Tipo() As Integer
+        Get
+            Return Me.tipoField
+        End Get
+        Set
+            Me.tipoField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A single result value. Valor is always text, and Tipo travels next to it as its own element.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Resultados
+    
+    Private valorField As String
+    
+    Private tipoField As TiposDato
+    
+    Public Property Valor() As String
+        Get
+            Return Me.valorField
+        End Get
+        Set
+            Me.valorField = value
+        End Set
+    End Property
+    
+    Public Property Tipo() As TiposDato
+        Get
+            Return Me.tipoField
+        End Get
+        Set
+            Me.tipoField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' One report parameter. IdReporte links it to its Reportes entry by value only, with no object
+''' reference.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Parametros
+    
+    Private idParametroField As Integer
+    
+    Private idReporteField As Integer
+    
+    Private parametroField As String
+    
+    Private tipoField As TiposDato
+    
+    Private etiquetaField As String
+    
+    Public Property IdParametro() As Integer
+        Get
+            Return Me.idParametroField
+        End Get
+        Set
+            Me.idParametroField = value
+        End Set
+    End Property
+    
+    Public Property IdReporte() As Integer
+        Get
+            Return Me.idReporteField
+        End Get
+        Set
+            Me.idReporteField = value
+        End Set
+    End Property
+    
+    Public Property Parametro() As String
+        Get
+            Return Me.parametroField
+        End Get
+        Set
+            Me.parametroField = value
+        End Set
+    End Property
+    
+    Public Property Tipo() As TiposDato
+        Get
+            Return Me.tipoField
+        End Get
+        Set
+            Me.tipoField = value
+        End Set
+    End Property
+    
+    Public Property Etiqueta() As String
+        Get
+            Return Me.etiquetaField
+        End Get
+        Set
+            Me.etiquetaField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' A report description. Parametros nests one Parametros element per entry.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class Reportes
+    
+    Private idReporteField As Integer
+    
+    Private nombreReporteField As String
+    
+    ''' <summary>
+    ''' The XML element name contains ñ. XML allows it, but the service must use exactly the
+    ''' same character, or the value stays 0.
+    ''' </summary>
+    Private tamañoField As Integer
+    
+    Private nombreFisicoField As String
+    
+    Private colorField As Integer
+    
+    Private imagenField As String
+    
+    ''' <summary>
+    ''' Items are named Parametros after their type. The array is Nothing when the element is
+    ''' absent.
+    ''' </summary>
+    Private parametrosField() As Parametros
+    
+    Private storeProcedureField As String
+    
+    Public Property IdReporte() As Integer
+        Get
+            Return Me.idReporteField
+        End Get
+        Set
+            Me.idReporteField = value
+        End Set
+    End Property
+    
+    Public Property NombreReporte() As String
+        Get
+            Return Me.nombreReporteField
+        End Get
+        Set
+            Me.nombreReporteField = value
+        End Set
+    End Property
+    
+    Public Property Tamaño() As Integer
+        Get
+            Return Me.tamañoField
+        End Get
+        Set
+            Me.tamañoField = value
+        End Set
+    End Property
+    
+    Public Property NombreFisico() As String
+        Get
+            Return Me.nombreFisicoField
+        End Get
+        Set
+            Me.nombreFisicoField = value
+        End Set
+    End Property
+    
+    Public Property Color() As Integer
+        Get
+            Return Me.colorField
+        End Get
+        Set
+            Me.colorField = value
+        End Set
+    End Property
+    
+    Public Property Imagen() As String
+        Get
+            Return Me.imagenField
+        End Get
+        Set
+            Me.imagenField = value
+        End Set
+    End Property
+    
+    Public Property Parametros() As Parametros()
+        Get
+            Return Me.parametrosField
+        End Get
+        Set
+            Me.parametrosField = value
+        End Set
+    End Property
+    
+    Public Property StoreProcedure() As String
+        Get
+            Return Me.storeProcedureField
+        End Get
+        Set
+            Me.storeProcedureField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' One download location. Internet is False when the element is missing.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Xml", "4.6.79.0"),  _
+ System.SerializableAttribute(),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Xml.Serialization.XmlTypeAttribute([Namespace]:="http://tempuri.org/")>  _
+Public Class RutasDescarga
+    
+    Private rutaField As String
+    
+    Private internetField As Boolean
+    
+    Public Property Ruta() As String
+        Get
+            Return Me.rutaField
+        End Get
+        Set
+            Me.rutaField = value
+        End Set
+    End Property
+    
+    Public Property Internet() As Boolean
+        Get
+            Return Me.internetField
+        End Get
+        Set
+            Me.internetField = value
+        End Set
+    End Property
+End Class
+
+''' <summary>
+''' Async result of EstaActivo. The base class adds Error, Cancelled and UserState.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class EstaActivoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    ''' <summary>
+    ''' Holds the reply values in order. Result reads index 0 and ignores the rest.
+    ''' </summary>
+    Private results() As Object
+    
+    ''' <summary>
+    ''' Friend, so only code in this assembly builds these arguments. The array is stored as
+    ''' passed, not copied, so the caller must not refill it after raising the event.
+    ''' </summary>
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            ' If the call failed, this throws a TargetInvocationException that wraps Error. If
+            ' it was cancelled, it throws an InvalidOperationException. It runs before results
+            ' is read, because after a failure or cancel the array may hold nothing usable.
+            ' Handlers should test e.Error and e.Cancelled before they touch Result.
+            Me.RaiseExceptionIfNecessary
+            ' Only the first slot is read. Converting an empty slot to Boolean gives False, so
+            ' a missing reply value looks the same as a real False.
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Each Obtener call has its own args type even when Result has the same shape. A handler for
+''' one event cannot accept another.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerActualizacionesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Actualizacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            ' The cast passes Nothing through, so Result can be Nothing as well as an empty
+            ' array. Check for Nothing before looping.
+            Return CType(Me.results(0),Actualizacion())
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ValidaProcesadoCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerActualizacionesHistCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Actualizacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Actualizacion())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Same shape as ObtenerActualizacionesCompletedEventArgs, but a distinct type that cannot be
+''' cast to it.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerActualizacionesV2CompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Actualizacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Actualizacion())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Same shape as the V2 args, and likewise a separate type.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerActualizacionesV3CompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Actualizacion()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Actualizacion())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Result holds the download routes. It can be Nothing when the reply carries no array.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerRutasActualizacionesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As RutasDescarga()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),RutasDescarga())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Boolean result. An empty reply slot reads as False, the same as a rejected login.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class AutentificarDominioLoginCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Boolean
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Boolean)
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Result is the reply string as received. It can be Nothing.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class EjecutarReporteCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As String
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),String)
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Result is the report list. Each entry's Parametros may itself be Nothing.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerReportesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Reportes()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Reportes())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Result is the module list, with the images already decoded from base64 into byte arrays.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerModulosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Modulos()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Modulos())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Result is the role array. It can be Nothing.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerRolesCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Rol()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Rol())
+        End Get
+    End Property
+End Class
+
+''' <summary>
+''' Result is the user array. The list includes every user's photo bytes.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code")>  _
+Public Class ObtenerUsuariosCompletedEventArgs
+    Inherits System.ComponentModel.AsyncCompletedEventArgs
+    
+    Private results() As Object
+    
+    Friend Sub New(ByVal results() As Object, ByVal exception As System.Exception, ByVal cancelled As Boolean, ByVal userState As Object)
+        MyBase.New(exception, cancelled, userState)
+        Me.results = results
+    End Sub
+    
+    Public ReadOnly Property Result() As Usuario()
+        Get
+            Me.RaiseExceptionIfNecessary
+            Return CType(Me.results(0),Usuario())
+        End Get
+    End Property
+End Class
