@@ -10,6 +10,382 @@ Imports System.Xml.Serialization
 
 
 ''' <summary>
+''' The client of the service. Each operation has a synchronous method, two XxxAsync overloads
+''' and an XxxCompleted event. Url is left empty: the caller sets it to the service's address.
+''' </summary>
+<System.CodeDom.Compiler.GeneratedCodeAttribute("System.Web.Services", "4.6.79.0"),  _
+ System.Diagnostics.DebuggerStepThroughAttribute(),  _
+ System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ System.Web.Services.WebServiceBindingAttribute(Name:="ServicioSoap", [Namespace]:="http://tempuri.org/")>  _
+Public Class Servicio
+    Inherits System.Web.Services.Protocols.SoapHttpClientProtocol
+    
+    Private EstaActivoOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerLoginOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private AutentificarDominioLoginOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerUsuariosOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private BuscarUsuarioOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerUsuariosXRolOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private CrearUsuarioOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private Modifica_UsuarioOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerRolesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private BuscarRolesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private CrearRolOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ModificaRolOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private EliminaRolOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Public Event EstaActivoCompleted As EstaActivoCompletedEventHandler
+    
+    Public Event ObtenerLoginCompleted As ObtenerLoginCompletedEventHandler
+    
+    Public Event AutentificarDominioLoginCompleted As AutentificarDominioLoginCompletedEventHandler
+    
+    Public Event ObtenerUsuariosCompleted As ObtenerUsuariosCompletedEventHandler
+    
+    Public Event BuscarUsuarioCompleted As BuscarUsuarioCompletedEventHandler
+    
+    Public Event ObtenerUsuariosXRolCompleted As ObtenerUsuariosXRolCompletedEventHandler
+    
+    Public Event CrearUsuarioCompleted As CrearUsuarioCompletedEventHandler
+    
+    Public Event Modifica_UsuarioCompleted As Modifica_UsuarioCompletedEventHandler
+    
+    Public Event ObtenerRolesCompleted As ObtenerRolesCompletedEventHandler
+    
+    Public Event BuscarRolesCompleted As BuscarRolesCompletedEventHandler
+    
+    Public Event CrearRolCompleted As CrearRolCompletedEventHandler
+    
+    Public Event ModificaRolCompleted As ModificaRolCompletedEventHandler
+    
+    Public Event EliminaRolCompleted As EliminaRolCompletedEventHandler
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EstaActivo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function EstaActivo() As Boolean
+        Dim results() As Object = Me.Invoke("EstaActivo", New Object(-1) {})
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Overloads Sub EstaActivoAsync()
+        Me.EstaActivoAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub EstaActivoAsync(ByVal userState As Object)
+        If (Me.EstaActivoOperationCompleted Is Nothing) Then
+            Me.EstaActivoOperationCompleted = AddressOf Me.OnEstaActivoOperationCompleted
+        End If
+        Me.InvokeAsync("EstaActivo", New Object(-1) {}, Me.EstaActivoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEstaActivoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EstaActivoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EstaActivoCompleted(Me, New EstaActivoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerLogin", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerLogin(ByVal usuario As String, ByVal password As String) As Usuario
+        Dim results() As Object = Me.Invoke("ObtenerLogin", New Object() {usuario, password})
+        Return CType(results(0),Usuario)
+    End Function
+    
+    Public Overloads Sub ObtenerLoginAsync(ByVal usuario As String, ByVal password As String)
+        Me.ObtenerLoginAsync(usuario, password, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerLoginAsync(ByVal usuario As String, ByVal password As String, ByVal userState As Object)
+        If (Me.ObtenerLoginOperationCompleted Is Nothing) Then
+            Me.ObtenerLoginOperationCompleted = AddressOf Me.OnObtenerLoginOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerLogin", New Object() {usuario, password}, Me.ObtenerLoginOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerLoginOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerLoginCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerLoginCompleted(Me, New ObtenerLoginCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/AutentificarDominioLogin", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function AutentificarDominioLogin(ByVal usuario As String, ByVal password As String, ByVal dominio As String) As Boolean
+        Dim results() As Object = Me.Invoke("AutentificarDominioLogin", New Object() {usuario, password, dominio})
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Overloads Sub AutentificarDominioLoginAsync(ByVal usuario As String, ByVal password As String, ByVal dominio As String)
+        Me.AutentificarDominioLoginAsync(usuario, password, dominio, Nothing)
+    End Sub
+    
+    Public Overloads Sub AutentificarDominioLoginAsync(ByVal usuario As String, ByVal password As String, ByVal dominio As String, ByVal userState As Object)
+        If (Me.AutentificarDominioLoginOperationCompleted Is Nothing) Then
+            Me.AutentificarDominioLoginOperationCompleted = AddressOf Me.OnAutentificarDominioLoginOperationCompleted
+        End If
+        Me.InvokeAsync("AutentificarDominioLogin", New Object() {usuario, password, dominio}, Me.AutentificarDominioLoginOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnAutentificarDominioLoginOperationCompleted(ByVal arg As Object)
+        If (Not (Me.AutentificarDominioLoginCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent AutentificarDominioLoginCompleted(Me, New AutentificarDominioLoginCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerUsuarios", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerUsuarios() As Usuario()
+        Dim results() As Object = Me.Invoke("ObtenerUsuarios", New Object(-1) {})
+        Return CType(results(0),Usuario())
+    End Function
+    
+    Public Overloads Sub ObtenerUsuariosAsync()
+        Me.ObtenerUsuariosAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerUsuariosAsync(ByVal userState As Object)
+        If (Me.ObtenerUsuariosOperationCompleted Is Nothing) Then
+            Me.ObtenerUsuariosOperationCompleted = AddressOf Me.OnObtenerUsuariosOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerUsuarios", New Object(-1) {}, Me.ObtenerUsuariosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerUsuariosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerUsuariosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerUsuariosCompleted(Me, New ObtenerUsuariosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/BuscarUsuario", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function BuscarUsuario(ByVal usuario As String) As Usuario()
+        Dim results() As Object = Me.Invoke("BuscarUsuario", New Object() {usuario})
+        Return CType(results(0),Usuario())
+    End Function
+    
+    Public Overloads Sub BuscarUsuarioAsync(ByVal usuario As String)
+        Me.BuscarUsuarioAsync(usuario, Nothing)
+    End Sub
+    
+    Public Overloads Sub BuscarUsuarioAsync(ByVal usuario As String, ByVal userState As Object)
+        If (Me.BuscarUsuarioOperationCompleted Is Nothing) Then
+            Me.BuscarUsuarioOperationCompleted = AddressOf Me.OnBuscarUsuarioOperationCompleted
+        End If
+        Me.InvokeAsync("BuscarUsuario", New Object() {usuario}, Me.BuscarUsuarioOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnBuscarUsuarioOperationCompleted(ByVal arg As Object)
+        If (Not (Me.BuscarUsuarioCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent BuscarUsuarioCompleted(Me, New BuscarUsuarioCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerUsuariosXRol", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerUsuariosXRol(ByVal llaveRol As Integer) As Usuario()
+        Dim results() As Object = Me.Invoke("ObtenerUsuariosXRol", New Object() {llaveRol})
+        Return CType(results(0),Usuario())
+    End Function
+    
+    Public Overloads Sub ObtenerUsuariosXRolAsync(ByVal llaveRol As Integer)
+        Me.ObtenerUsuariosXRolAsync(llaveRol, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerUsuariosXRolAsync(ByVal llaveRol As Integer, ByVal userState As Object)
+        If (Me.ObtenerUsuariosXRolOperationCompleted Is Nothing) Then
+            Me.ObtenerUsuariosXRolOperationCompleted = AddressOf Me.OnObtenerUsuariosXRolOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerUsuariosXRol", New Object() {llaveRol}, Me.ObtenerUsuariosXRolOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerUsuariosXRolOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerUsuariosXRolCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerUsuariosXRolCompleted(Me, New ObtenerUsuariosXRolCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CrearUsuario", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function CrearUsuario(ByVal usuario As Usuario) As Boolean
+        Dim results() As Object = Me.Invoke("CrearUsuario", New Object() {usuario})
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Overloads Sub CrearUsuarioAsync(ByVal usuario As Usuario)
+        Me.CrearUsuarioAsync(usuario, Nothing)
+    End Sub
+    
+    Public Overloads Sub CrearUsuarioAsync(ByVal usuario As Usuario, ByVal userState As Object)
+        If (Me.CrearUsuarioOperationCompleted Is Nothing) Then
+            Me.CrearUsuarioOperationCompleted = AddressOf Me.OnCrearUsuarioOperationCompleted
+        End If
+        Me.InvokeAsync("CrearUsuario", New Object() {usuario}, Me.CrearUsuarioOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCrearUsuarioOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CrearUsuarioCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CrearUsuarioCompleted(Me, New CrearUsuarioCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Modifica_Usuario", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub Modifica_Usuario(ByVal usuario As Usuario)
+        Me.Invoke("Modifica_Usuario", New Object() {usuario})
+    End Sub
+    
+    Public Overloads Sub Modifica_UsuarioAsync(ByVal usuario As Usuario)
+        Me.Modifica_UsuarioAsync(usuario, Nothing)
+    End Sub
+    
+    Public Overloads Sub Modifica_UsuarioAsync(ByVal usuario As Usuario, ByVal userState As Object)
+        If (Me.Modifica_UsuarioOperationCompleted Is Nothing) Then
+            Me.Modifica_UsuarioOperationCompleted = AddressOf Me.OnModifica_UsuarioOperationCompleted
+        End If
+        Me.InvokeAsync("Modifica_Usuario", New Object() {usuario}, Me.Modifica_UsuarioOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnModifica_UsuarioOperationCompleted(ByVal arg As Object)
+        If (Not (Me.Modifica_UsuarioCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent Modifica_UsuarioCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerRoles", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerRoles() As Rol()
+        Dim results() As Object = Me.Invoke("ObtenerRoles", New Object(-1) {})
+        Return CType(results(0),Rol())
+    End Function
+    
+    Public Overloads Sub ObtenerRolesAsync()
+        Me.ObtenerRolesAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerRolesAsync(ByVal userState As Object)
+        If (Me.ObtenerRolesOperationCompleted Is Nothing) Then
+            Me.ObtenerRolesOperationCompleted = AddressOf Me.OnObtenerRolesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerRoles", New Object(-1) {}, Me.ObtenerRolesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerRolesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerRolesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerRolesCompleted(Me, New ObtenerRolesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/BuscarRoles", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function BuscarRoles(ByVal nombre As String) As Rol()
+        Dim results() As Object = Me.Invoke("BuscarRoles", New Object() {nombre})
+        Return CType(results(0),Rol())
+    End Function
+    
+    Public Overloads Sub BuscarRolesAsync(ByVal nombre As String)
+        Me.BuscarRolesAsync(nombre, Nothing)
+    End Sub
+    
+    Public Overloads Sub BuscarRolesAsync(ByVal nombre As String, ByVal userState As Object)
+        If (Me.BuscarRolesOperationCompleted Is Nothing) Then
+            Me.BuscarRolesOperationCompleted = AddressOf Me.OnBuscarRolesOperationCompleted
+        End If
+        Me.InvokeAsync("BuscarRoles", New Object() {nombre}, Me.BuscarRolesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnBuscarRolesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.BuscarRolesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent BuscarRolesCompleted(Me, New BuscarRolesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CrearRol", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub CrearRol(ByVal rol As Rol)
+        Me.Invoke("CrearRol", New Object() {rol})
+    End Sub
+    
+    Public Overloads Sub CrearRolAsync(ByVal rol As Rol)
+        Me.CrearRolAsync(rol, Nothing)
+    End Sub
+    
+    Public Overloads Sub CrearRolAsync(ByVal rol As Rol, ByVal userState As Object)
+        If (Me.CrearRolOperationCompleted Is Nothing) Then
+            Me.CrearRolOperationCompleted = AddressOf Me.OnCrearRolOperationCompleted
+        End If
+        Me.InvokeAsync("CrearRol", New Object() {rol}, Me.CrearRolOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCrearRolOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CrearRolCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CrearRolCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ModificaRol", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub ModificaRol(ByVal rol As Rol)
+        Me.Invoke("ModificaRol", New Object() {rol})
+    End Sub
+    
+    Public Overloads Sub ModificaRolAsync(ByVal rol As Rol)
+        Me.ModificaRolAsync(rol, Nothing)
+    End Sub
+    
+    Public Overloads Sub ModificaRolAsync(ByVal rol As Rol, ByVal userState As Object)
+        If (Me.ModificaRolOperationCompleted Is Nothing) Then
+            Me.ModificaRolOperationCompleted = AddressOf Me.OnModificaRolOperationCompleted
+        End If
+        Me.InvokeAsync("ModificaRol", New Object() {rol}, Me.ModificaRolOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnModificaRolOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ModificaRolCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ModificaRolCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EliminaRol", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EliminaRol(ByVal llaveRol As Integer)
+        Me.Invoke("EliminaRol", New Object() {llaveRol})
+    End Sub
+    
+    Public Overloads Sub EliminaRolAsync(ByVal llaveRol As Integer)
+        Me.EliminaRolAsync(llaveRol, Nothing)
+    End Sub
+    
+    Public Overloads Sub EliminaRolAsync(ByVal llaveRol As Integer, ByVal userState As Object)
+        If (Me.EliminaRolOperationCompleted Is Nothing) Then
+            Me.EliminaRolOperationCompleted = AddressOf Me.OnEliminaRolOperationCompleted
+        End If
+        Me.InvokeAsync("EliminaRol", New Object() {llaveRol}, Me.EliminaRolOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEliminaRolOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EliminaRolCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EliminaRolCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    Public Shadows Sub CancelAsync(ByVal userState As Object)
+        MyBase.CancelAsync(userState)
+    End Sub
+End Class
+
+''' <summary>
 ''' XmlSerializer maps this class by its public read/write properties. It writes elements in
 ''' declaration order, and it needs a public parameterless constructor. Every class here relies
 ''' on the implicit constructor, so adding one with parameters also requires an explicit empty

@@ -1,0 +1,103 @@
+' Stand-in for the real service: does what ../../shared/operaciones.md says for each operation,
+' keeping its records in memory for as long as the program runs.
+Imports System.Web.Services
+Imports BraviTro.ServicioWeb
+
+<WebService([Namespace]:="http://tempuri.org/"),
+ WebServiceBinding(Name:="ServicioSoap", [Namespace]:="http://tempuri.org/")>
+Public Class Servicio
+    Inherits WebService
+
+    Private Shared ReadOnly usuarios As New List(Of Usuario)
+    Private Shared ReadOnly roles As New List(Of Rol)
+    Private Shared ReadOnly ultimasLlaves As New Dictionary(Of String, Integer)
+
+    ''' <summary>The next key of a kind of record: 1, 2, 3...</summary>
+    Private Shared Function NuevaLlave(ByVal tipo As String) As Integer
+        Dim ultima As Integer = 0
+        ultimasLlaves.TryGetValue(tipo, ultima)
+        ultimasLlaves(tipo) = ultima + 1
+        Return ultima + 1
+    End Function
+
+    ''' <summary>Where the record with that key stands; a key it does not hold throws.</summary>
+    Private Shared Function Posicion(Of T)(ByVal lista As List(Of T), ByVal conLlave As Predicate(Of T)) As Integer
+        Dim i As Integer = lista.FindIndex(conLlave)
+        If i < 0 Then Throw New ArgumentException("No existe un registro con esa llave.")
+        Return i
+    End Function
+
+    Private Shared Function Contiene(ByVal texto As String, ByVal parte As String) As Boolean
+        Return texto IsNot Nothing AndAlso texto.IndexOf(parte, StringComparison.OrdinalIgnoreCase) >= 0
+    End Function
+
+    <WebMethod()>
+    Public Function EstaActivo() As Boolean
+        Return True
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerLogin(ByVal usuario As String, ByVal password As String) As Usuario
+        Return usuarios.Find(Function(u) u.Activo AndAlso u.Usuario1 = usuario AndAlso u.Password = password)
+    End Function
+
+    <WebMethod()>
+    Public Function AutentificarDominioLogin(ByVal usuario As String, ByVal password As String, ByVal dominio As String) As Boolean
+        Return ObtenerLogin(usuario, password) IsNot Nothing
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerUsuarios() As Usuario()
+        Return usuarios.ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function BuscarUsuario(ByVal usuario As String) As Usuario()
+        Return usuarios.FindAll(Function(u) Contiene(u.Usuario1, usuario) OrElse Contiene(u.Nombre, usuario)).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerUsuariosXRol(ByVal llaveRol As Integer) As Usuario()
+        Return usuarios.FindAll(Function(u) u.Rol = llaveRol).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function CrearUsuario(ByVal usuario As Usuario) As Boolean
+        If usuarios.Exists(Function(u) u.Usuario1 = usuario.Usuario1) Then Return False
+        usuario.LlaveUsuario = NuevaLlave("Usuario")
+        usuario.FechaAlta = Date.Today
+        usuarios.Add(usuario)
+        Return True
+    End Function
+
+    <WebMethod()>
+    Public Sub Modifica_Usuario(ByVal usuario As Usuario)
+        usuarios(Posicion(usuarios, Function(u) u.LlaveUsuario = usuario.LlaveUsuario)) = usuario
+    End Sub
+
+    <WebMethod()>
+    Public Function ObtenerRoles() As Rol()
+        Return roles.ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function BuscarRoles(ByVal nombre As String) As Rol()
+        Return roles.FindAll(Function(r) Contiene(r.Nombre, nombre)).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Sub CrearRol(ByVal rol As Rol)
+        rol.LlaveRol = NuevaLlave("Rol")
+        roles.Add(rol)
+    End Sub
+
+    <WebMethod()>
+    Public Sub ModificaRol(ByVal rol As Rol)
+        roles(Posicion(roles, Function(r) r.LlaveRol = rol.LlaveRol)) = rol
+    End Sub
+
+    <WebMethod()>
+    Public Sub EliminaRol(ByVal llaveRol As Integer)
+        roles.RemoveAt(Posicion(roles, Function(r) r.LlaveRol = llaveRol))
+    End Sub
+End Class
