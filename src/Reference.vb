@@ -46,6 +46,30 @@ Public Class Servicio
     
     Private EliminaRolOperationCompleted As System.Threading.SendOrPostCallback
     
+    Private ObtenerPermisosOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private Actualiza_PermisosOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private GuardarTiposPermisosEspecialesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerTiposPermisosEspecialesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private GuardarPermisosEspecialesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerPermisosEspecialesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private CrearModuloOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private EditarModuloOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerModulosOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerTodosModulosOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerTodosModulosLikeOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ValidaModuloOperationCompleted As System.Threading.SendOrPostCallback
+    
     Public Event EstaActivoCompleted As EstaActivoCompletedEventHandler
     
     Public Event ObtenerLoginCompleted As ObtenerLoginCompletedEventHandler
@@ -71,6 +95,30 @@ Public Class Servicio
     Public Event ModificaRolCompleted As ModificaRolCompletedEventHandler
     
     Public Event EliminaRolCompleted As EliminaRolCompletedEventHandler
+    
+    Public Event ObtenerPermisosCompleted As ObtenerPermisosCompletedEventHandler
+    
+    Public Event Actualiza_PermisosCompleted As Actualiza_PermisosCompletedEventHandler
+    
+    Public Event GuardarTiposPermisosEspecialesCompleted As GuardarTiposPermisosEspecialesCompletedEventHandler
+    
+    Public Event ObtenerTiposPermisosEspecialesCompleted As ObtenerTiposPermisosEspecialesCompletedEventHandler
+    
+    Public Event GuardarPermisosEspecialesCompleted As GuardarPermisosEspecialesCompletedEventHandler
+    
+    Public Event ObtenerPermisosEspecialesCompleted As ObtenerPermisosEspecialesCompletedEventHandler
+    
+    Public Event CrearModuloCompleted As CrearModuloCompletedEventHandler
+    
+    Public Event EditarModuloCompleted As EditarModuloCompletedEventHandler
+    
+    Public Event ObtenerModulosCompleted As ObtenerModulosCompletedEventHandler
+    
+    Public Event ObtenerTodosModulosCompleted As ObtenerTodosModulosCompletedEventHandler
+    
+    Public Event ObtenerTodosModulosLikeCompleted As ObtenerTodosModulosLikeCompletedEventHandler
+    
+    Public Event ValidaModuloCompleted As ValidaModuloCompletedEventHandler
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EstaActivo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function EstaActivo() As Boolean
@@ -377,6 +425,289 @@ Public Class Servicio
         If (Not (Me.EliminaRolCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent EliminaRolCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerPermisos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerPermisos(ByVal tipoPermiso As Integer, ByVal llaveObjeto As Integer) As Permiso()
+        Dim results() As Object = Me.Invoke("ObtenerPermisos", New Object() {tipoPermiso, llaveObjeto})
+        Return CType(results(0),Permiso())
+    End Function
+    
+    Public Overloads Sub ObtenerPermisosAsync(ByVal tipoPermiso As Integer, ByVal llaveObjeto As Integer)
+        Me.ObtenerPermisosAsync(tipoPermiso, llaveObjeto, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerPermisosAsync(ByVal tipoPermiso As Integer, ByVal llaveObjeto As Integer, ByVal userState As Object)
+        If (Me.ObtenerPermisosOperationCompleted Is Nothing) Then
+            Me.ObtenerPermisosOperationCompleted = AddressOf Me.OnObtenerPermisosOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerPermisos", New Object() {tipoPermiso, llaveObjeto}, Me.ObtenerPermisosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerPermisosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerPermisosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerPermisosCompleted(Me, New ObtenerPermisosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Actualiza_Permisos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub Actualiza_Permisos(ByVal permisos As Permiso())
+        Me.Invoke("Actualiza_Permisos", New Object() {permisos})
+    End Sub
+    
+    Public Overloads Sub Actualiza_PermisosAsync(ByVal permisos As Permiso())
+        Me.Actualiza_PermisosAsync(permisos, Nothing)
+    End Sub
+    
+    Public Overloads Sub Actualiza_PermisosAsync(ByVal permisos As Permiso(), ByVal userState As Object)
+        If (Me.Actualiza_PermisosOperationCompleted Is Nothing) Then
+            Me.Actualiza_PermisosOperationCompleted = AddressOf Me.OnActualiza_PermisosOperationCompleted
+        End If
+        Me.InvokeAsync("Actualiza_Permisos", New Object() {permisos}, Me.Actualiza_PermisosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActualiza_PermisosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.Actualiza_PermisosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent Actualiza_PermisosCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GuardarTiposPermisosEspeciales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub GuardarTiposPermisosEspeciales(ByVal tipos As TipoPermisoEspecial())
+        Me.Invoke("GuardarTiposPermisosEspeciales", New Object() {tipos})
+    End Sub
+    
+    Public Overloads Sub GuardarTiposPermisosEspecialesAsync(ByVal tipos As TipoPermisoEspecial())
+        Me.GuardarTiposPermisosEspecialesAsync(tipos, Nothing)
+    End Sub
+    
+    Public Overloads Sub GuardarTiposPermisosEspecialesAsync(ByVal tipos As TipoPermisoEspecial(), ByVal userState As Object)
+        If (Me.GuardarTiposPermisosEspecialesOperationCompleted Is Nothing) Then
+            Me.GuardarTiposPermisosEspecialesOperationCompleted = AddressOf Me.OnGuardarTiposPermisosEspecialesOperationCompleted
+        End If
+        Me.InvokeAsync("GuardarTiposPermisosEspeciales", New Object() {tipos}, Me.GuardarTiposPermisosEspecialesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGuardarTiposPermisosEspecialesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GuardarTiposPermisosEspecialesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GuardarTiposPermisosEspecialesCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerTiposPermisosEspeciales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerTiposPermisosEspeciales(ByVal modulo As String) As TipoPermisoEspecial()
+        Dim results() As Object = Me.Invoke("ObtenerTiposPermisosEspeciales", New Object() {modulo})
+        Return CType(results(0),TipoPermisoEspecial())
+    End Function
+    
+    Public Overloads Sub ObtenerTiposPermisosEspecialesAsync(ByVal modulo As String)
+        Me.ObtenerTiposPermisosEspecialesAsync(modulo, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerTiposPermisosEspecialesAsync(ByVal modulo As String, ByVal userState As Object)
+        If (Me.ObtenerTiposPermisosEspecialesOperationCompleted Is Nothing) Then
+            Me.ObtenerTiposPermisosEspecialesOperationCompleted = AddressOf Me.OnObtenerTiposPermisosEspecialesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerTiposPermisosEspeciales", New Object() {modulo}, Me.ObtenerTiposPermisosEspecialesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerTiposPermisosEspecialesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerTiposPermisosEspecialesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerTiposPermisosEspecialesCompleted(Me, New ObtenerTiposPermisosEspecialesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/GuardarPermisosEspeciales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub GuardarPermisosEspeciales(ByVal permisos As PermisosEspeciales)
+        Me.Invoke("GuardarPermisosEspeciales", New Object() {permisos})
+    End Sub
+    
+    Public Overloads Sub GuardarPermisosEspecialesAsync(ByVal permisos As PermisosEspeciales)
+        Me.GuardarPermisosEspecialesAsync(permisos, Nothing)
+    End Sub
+    
+    Public Overloads Sub GuardarPermisosEspecialesAsync(ByVal permisos As PermisosEspeciales, ByVal userState As Object)
+        If (Me.GuardarPermisosEspecialesOperationCompleted Is Nothing) Then
+            Me.GuardarPermisosEspecialesOperationCompleted = AddressOf Me.OnGuardarPermisosEspecialesOperationCompleted
+        End If
+        Me.InvokeAsync("GuardarPermisosEspeciales", New Object() {permisos}, Me.GuardarPermisosEspecialesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnGuardarPermisosEspecialesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.GuardarPermisosEspecialesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent GuardarPermisosEspecialesCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerPermisosEspeciales", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerPermisosEspeciales(ByVal modulo As String, ByVal usuario As String) As PermisosEspeciales
+        Dim results() As Object = Me.Invoke("ObtenerPermisosEspeciales", New Object() {modulo, usuario})
+        Return CType(results(0),PermisosEspeciales)
+    End Function
+    
+    Public Overloads Sub ObtenerPermisosEspecialesAsync(ByVal modulo As String, ByVal usuario As String)
+        Me.ObtenerPermisosEspecialesAsync(modulo, usuario, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerPermisosEspecialesAsync(ByVal modulo As String, ByVal usuario As String, ByVal userState As Object)
+        If (Me.ObtenerPermisosEspecialesOperationCompleted Is Nothing) Then
+            Me.ObtenerPermisosEspecialesOperationCompleted = AddressOf Me.OnObtenerPermisosEspecialesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerPermisosEspeciales", New Object() {modulo, usuario}, Me.ObtenerPermisosEspecialesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerPermisosEspecialesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerPermisosEspecialesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerPermisosEspecialesCompleted(Me, New ObtenerPermisosEspecialesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CrearModulo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub CrearModulo(ByVal modulo As Modulos)
+        Me.Invoke("CrearModulo", New Object() {modulo})
+    End Sub
+    
+    Public Overloads Sub CrearModuloAsync(ByVal modulo As Modulos)
+        Me.CrearModuloAsync(modulo, Nothing)
+    End Sub
+    
+    Public Overloads Sub CrearModuloAsync(ByVal modulo As Modulos, ByVal userState As Object)
+        If (Me.CrearModuloOperationCompleted Is Nothing) Then
+            Me.CrearModuloOperationCompleted = AddressOf Me.OnCrearModuloOperationCompleted
+        End If
+        Me.InvokeAsync("CrearModulo", New Object() {modulo}, Me.CrearModuloOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCrearModuloOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CrearModuloCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CrearModuloCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EditarModulo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EditarModulo(ByVal modulo As Modulos)
+        Me.Invoke("EditarModulo", New Object() {modulo})
+    End Sub
+    
+    Public Overloads Sub EditarModuloAsync(ByVal modulo As Modulos)
+        Me.EditarModuloAsync(modulo, Nothing)
+    End Sub
+    
+    Public Overloads Sub EditarModuloAsync(ByVal modulo As Modulos, ByVal userState As Object)
+        If (Me.EditarModuloOperationCompleted Is Nothing) Then
+            Me.EditarModuloOperationCompleted = AddressOf Me.OnEditarModuloOperationCompleted
+        End If
+        Me.InvokeAsync("EditarModulo", New Object() {modulo}, Me.EditarModuloOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEditarModuloOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EditarModuloCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EditarModuloCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerModulos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerModulos() As Modulos()
+        Dim results() As Object = Me.Invoke("ObtenerModulos", New Object(-1) {})
+        Return CType(results(0),Modulos())
+    End Function
+    
+    Public Overloads Sub ObtenerModulosAsync()
+        Me.ObtenerModulosAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerModulosAsync(ByVal userState As Object)
+        If (Me.ObtenerModulosOperationCompleted Is Nothing) Then
+            Me.ObtenerModulosOperationCompleted = AddressOf Me.OnObtenerModulosOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerModulos", New Object(-1) {}, Me.ObtenerModulosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerModulosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerModulosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerModulosCompleted(Me, New ObtenerModulosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerTodosModulos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerTodosModulos() As Modulos()
+        Dim results() As Object = Me.Invoke("ObtenerTodosModulos", New Object(-1) {})
+        Return CType(results(0),Modulos())
+    End Function
+    
+    Public Overloads Sub ObtenerTodosModulosAsync()
+        Me.ObtenerTodosModulosAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerTodosModulosAsync(ByVal userState As Object)
+        If (Me.ObtenerTodosModulosOperationCompleted Is Nothing) Then
+            Me.ObtenerTodosModulosOperationCompleted = AddressOf Me.OnObtenerTodosModulosOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerTodosModulos", New Object(-1) {}, Me.ObtenerTodosModulosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerTodosModulosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerTodosModulosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerTodosModulosCompleted(Me, New ObtenerTodosModulosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerTodosModulosLike", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerTodosModulosLike(ByVal nombre As String) As Modulos()
+        Dim results() As Object = Me.Invoke("ObtenerTodosModulosLike", New Object() {nombre})
+        Return CType(results(0),Modulos())
+    End Function
+    
+    Public Overloads Sub ObtenerTodosModulosLikeAsync(ByVal nombre As String)
+        Me.ObtenerTodosModulosLikeAsync(nombre, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerTodosModulosLikeAsync(ByVal nombre As String, ByVal userState As Object)
+        If (Me.ObtenerTodosModulosLikeOperationCompleted Is Nothing) Then
+            Me.ObtenerTodosModulosLikeOperationCompleted = AddressOf Me.OnObtenerTodosModulosLikeOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerTodosModulosLike", New Object() {nombre}, Me.ObtenerTodosModulosLikeOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerTodosModulosLikeOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerTodosModulosLikeCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerTodosModulosLikeCompleted(Me, New ObtenerTodosModulosLikeCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ValidaModulo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ValidaModulo(ByVal nombre As String) As Boolean
+        Dim results() As Object = Me.Invoke("ValidaModulo", New Object() {nombre})
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Overloads Sub ValidaModuloAsync(ByVal nombre As String)
+        Me.ValidaModuloAsync(nombre, Nothing)
+    End Sub
+    
+    Public Overloads Sub ValidaModuloAsync(ByVal nombre As String, ByVal userState As Object)
+        If (Me.ValidaModuloOperationCompleted Is Nothing) Then
+            Me.ValidaModuloOperationCompleted = AddressOf Me.OnValidaModuloOperationCompleted
+        End If
+        Me.InvokeAsync("ValidaModulo", New Object() {nombre}, Me.ValidaModuloOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnValidaModuloOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ValidaModuloCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ValidaModuloCompleted(Me, New ValidaModuloCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     

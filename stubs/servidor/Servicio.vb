@@ -10,6 +10,11 @@ Public Class Servicio
 
     Private Shared ReadOnly usuarios As New List(Of Usuario)
     Private Shared ReadOnly roles As New List(Of Rol)
+    Private Shared ReadOnly permisos As New List(Of Permiso)
+    Private Shared ReadOnly tiposEspeciales As New List(Of TipoPermisoEspecial)
+    ''' <summary>The Valor of each special permission, by Modulo, Usuario and Id.</summary>
+    Private Shared ReadOnly valoresEspeciales As New Dictionary(Of String, Boolean)
+    Private Shared ReadOnly modulos As New List(Of Modulos)
     Private Shared ReadOnly ultimasLlaves As New Dictionary(Of String, Integer)
 
     ''' <summary>The next key of a kind of record: 1, 2, 3...</summary>
@@ -100,4 +105,93 @@ Public Class Servicio
     Public Sub EliminaRol(ByVal llaveRol As Integer)
         roles.RemoveAt(Posicion(roles, Function(r) r.LlaveRol = llaveRol))
     End Sub
+
+    <WebMethod()>
+    Public Function ObtenerPermisos(ByVal tipoPermiso As Integer, ByVal llaveObjeto As Integer) As Permiso()
+        Dim encontrados As List(Of Permiso) = permisos.FindAll(Function(p) p.TipoPermiso = tipoPermiso AndAlso p.LlaveObjeto = llaveObjeto)
+        For Each p As Permiso In encontrados
+            p.NombreModulo = modulos.Find(Function(m) m.LlaveModulo = p.LlaveModulo)?.Nombre
+        Next
+        Return encontrados.ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Sub Actualiza_Permisos(ByVal permisos() As Permiso)
+        For Each nuevo As Permiso In permisos
+            Dim i As Integer = Servicio.permisos.FindIndex(Function(p) p.TipoPermiso = nuevo.TipoPermiso AndAlso p.LlaveObjeto = nuevo.LlaveObjeto AndAlso p.LlaveModulo = nuevo.LlaveModulo)
+            If i >= 0 Then
+                Servicio.permisos(i) = nuevo
+            Else
+                nuevo.LlavePermiso = NuevaLlave("Permiso")
+                Servicio.permisos.Add(nuevo)
+            End If
+        Next
+    End Sub
+
+    <WebMethod()>
+    Public Sub GuardarTiposPermisosEspeciales(ByVal tipos() As TipoPermisoEspecial)
+        For Each tipo As TipoPermisoEspecial In tipos
+            If tipo.ID = 0 Then
+                tipo.ID = NuevaLlave("TipoPermisoEspecial")
+                tiposEspeciales.Add(tipo)
+            Else
+                tiposEspeciales(Posicion(tiposEspeciales, Function(t) t.ID = tipo.ID)) = tipo
+            End If
+        Next
+    End Sub
+
+    <WebMethod()>
+    Public Function ObtenerTiposPermisosEspeciales(ByVal modulo As String) As TipoPermisoEspecial()
+        Return tiposEspeciales.FindAll(Function(t) t.Modulo = modulo).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Sub GuardarPermisosEspeciales(ByVal permisos As PermisosEspeciales)
+        For Each permiso As TipoPermiso In permisos.Permisos
+            valoresEspeciales(permisos.Modulo & vbTab & permisos.Usuario & vbTab & permiso.Id) = permiso.Valor
+        Next
+    End Sub
+
+    <WebMethod()>
+    Public Function ObtenerPermisosEspeciales(ByVal modulo As String, ByVal usuario As String) As PermisosEspeciales
+        Dim resultado As New PermisosEspeciales With {.Modulo = modulo, .Usuario = usuario}
+        resultado.Permisos = ObtenerTiposPermisosEspeciales(modulo).Select(
+            Function(t)
+                Dim valor As Boolean = False
+                valoresEspeciales.TryGetValue(modulo & vbTab & usuario & vbTab & t.ID, valor)
+                Return New TipoPermiso With {.Id = t.ID, .Descripcion = t.Descripcion, .Valor = valor}
+            End Function).ToArray()
+        Return resultado
+    End Function
+
+    <WebMethod()>
+    Public Sub CrearModulo(ByVal modulo As Modulos)
+        modulo.LlaveModulo = NuevaLlave("Modulo")
+        modulos.Add(modulo)
+    End Sub
+
+    <WebMethod()>
+    Public Sub EditarModulo(ByVal modulo As Modulos)
+        modulos(Posicion(modulos, Function(m) m.LlaveModulo = modulo.LlaveModulo)) = modulo
+    End Sub
+
+    <WebMethod()>
+    Public Function ObtenerModulos() As Modulos()
+        Return modulos.Where(Function(m) m.Activo).OrderBy(Function(m) m.Orden).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerTodosModulos() As Modulos()
+        Return modulos.OrderBy(Function(m) m.Orden).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerTodosModulosLike(ByVal nombre As String) As Modulos()
+        Return modulos.Where(Function(m) Contiene(m.Nombre, nombre)).OrderBy(Function(m) m.Orden).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ValidaModulo(ByVal nombre As String) As Boolean
+        Return Not modulos.Exists(Function(m) m.Nombre = nombre)
+    End Function
 End Class
