@@ -70,6 +70,24 @@ Public Class Servicio
     
     Private ValidaModuloOperationCompleted As System.Threading.SendOrPostCallback
     
+    Private CrearReporteOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private EditarReporteOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerReportesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerParametrosOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private EjecutarReporteOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private CrearConexionOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private EditarConexionOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerConexionesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private DatosOperationCompleted As System.Threading.SendOrPostCallback
+    
     Public Event EstaActivoCompleted As EstaActivoCompletedEventHandler
     
     Public Event ObtenerLoginCompleted As ObtenerLoginCompletedEventHandler
@@ -119,6 +137,24 @@ Public Class Servicio
     Public Event ObtenerTodosModulosLikeCompleted As ObtenerTodosModulosLikeCompletedEventHandler
     
     Public Event ValidaModuloCompleted As ValidaModuloCompletedEventHandler
+    
+    Public Event CrearReporteCompleted As CrearReporteCompletedEventHandler
+    
+    Public Event EditarReporteCompleted As EditarReporteCompletedEventHandler
+    
+    Public Event ObtenerReportesCompleted As ObtenerReportesCompletedEventHandler
+    
+    Public Event ObtenerParametrosCompleted As ObtenerParametrosCompletedEventHandler
+    
+    Public Event EjecutarReporteCompleted As EjecutarReporteCompletedEventHandler
+    
+    Public Event CrearConexionCompleted As CrearConexionCompletedEventHandler
+    
+    Public Event EditarConexionCompleted As EditarConexionCompletedEventHandler
+    
+    Public Event ObtenerConexionesCompleted As ObtenerConexionesCompletedEventHandler
+    
+    Public Event DatosCompleted As DatosCompletedEventHandler
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EstaActivo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function EstaActivo() As Boolean
@@ -708,6 +744,218 @@ Public Class Servicio
         If (Not (Me.ValidaModuloCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent ValidaModuloCompleted(Me, New ValidaModuloCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CrearReporte", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub CrearReporte(ByVal reporte As Reportes)
+        Me.Invoke("CrearReporte", New Object() {reporte})
+    End Sub
+    
+    Public Overloads Sub CrearReporteAsync(ByVal reporte As Reportes)
+        Me.CrearReporteAsync(reporte, Nothing)
+    End Sub
+    
+    Public Overloads Sub CrearReporteAsync(ByVal reporte As Reportes, ByVal userState As Object)
+        If (Me.CrearReporteOperationCompleted Is Nothing) Then
+            Me.CrearReporteOperationCompleted = AddressOf Me.OnCrearReporteOperationCompleted
+        End If
+        Me.InvokeAsync("CrearReporte", New Object() {reporte}, Me.CrearReporteOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCrearReporteOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CrearReporteCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CrearReporteCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EditarReporte", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EditarReporte(ByVal reporte As Reportes)
+        Me.Invoke("EditarReporte", New Object() {reporte})
+    End Sub
+    
+    Public Overloads Sub EditarReporteAsync(ByVal reporte As Reportes)
+        Me.EditarReporteAsync(reporte, Nothing)
+    End Sub
+    
+    Public Overloads Sub EditarReporteAsync(ByVal reporte As Reportes, ByVal userState As Object)
+        If (Me.EditarReporteOperationCompleted Is Nothing) Then
+            Me.EditarReporteOperationCompleted = AddressOf Me.OnEditarReporteOperationCompleted
+        End If
+        Me.InvokeAsync("EditarReporte", New Object() {reporte}, Me.EditarReporteOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEditarReporteOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EditarReporteCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EditarReporteCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerReportes", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerReportes() As Reportes()
+        Dim results() As Object = Me.Invoke("ObtenerReportes", New Object(-1) {})
+        Return CType(results(0),Reportes())
+    End Function
+    
+    Public Overloads Sub ObtenerReportesAsync()
+        Me.ObtenerReportesAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerReportesAsync(ByVal userState As Object)
+        If (Me.ObtenerReportesOperationCompleted Is Nothing) Then
+            Me.ObtenerReportesOperationCompleted = AddressOf Me.OnObtenerReportesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerReportes", New Object(-1) {}, Me.ObtenerReportesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerReportesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerReportesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerReportesCompleted(Me, New ObtenerReportesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerParametros", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerParametros(ByVal idReporte As Integer) As Parametros()
+        Dim results() As Object = Me.Invoke("ObtenerParametros", New Object() {idReporte})
+        Return CType(results(0),Parametros())
+    End Function
+    
+    Public Overloads Sub ObtenerParametrosAsync(ByVal idReporte As Integer)
+        Me.ObtenerParametrosAsync(idReporte, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerParametrosAsync(ByVal idReporte As Integer, ByVal userState As Object)
+        If (Me.ObtenerParametrosOperationCompleted Is Nothing) Then
+            Me.ObtenerParametrosOperationCompleted = AddressOf Me.OnObtenerParametrosOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerParametros", New Object() {idReporte}, Me.ObtenerParametrosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerParametrosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerParametrosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerParametrosCompleted(Me, New ObtenerParametrosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EjecutarReporte", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function EjecutarReporte(ByVal idReporte As Integer, ByVal parametros As Resultados()) As String
+        Dim results() As Object = Me.Invoke("EjecutarReporte", New Object() {idReporte, parametros})
+        Return CType(results(0),String)
+    End Function
+    
+    Public Overloads Sub EjecutarReporteAsync(ByVal idReporte As Integer, ByVal parametros As Resultados())
+        Me.EjecutarReporteAsync(idReporte, parametros, Nothing)
+    End Sub
+    
+    Public Overloads Sub EjecutarReporteAsync(ByVal idReporte As Integer, ByVal parametros As Resultados(), ByVal userState As Object)
+        If (Me.EjecutarReporteOperationCompleted Is Nothing) Then
+            Me.EjecutarReporteOperationCompleted = AddressOf Me.OnEjecutarReporteOperationCompleted
+        End If
+        Me.InvokeAsync("EjecutarReporte", New Object() {idReporte, parametros}, Me.EjecutarReporteOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEjecutarReporteOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EjecutarReporteCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EjecutarReporteCompleted(Me, New EjecutarReporteCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/CrearConexion", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub CrearConexion(ByVal conexion As Conexiones)
+        Me.Invoke("CrearConexion", New Object() {conexion})
+    End Sub
+    
+    Public Overloads Sub CrearConexionAsync(ByVal conexion As Conexiones)
+        Me.CrearConexionAsync(conexion, Nothing)
+    End Sub
+    
+    Public Overloads Sub CrearConexionAsync(ByVal conexion As Conexiones, ByVal userState As Object)
+        If (Me.CrearConexionOperationCompleted Is Nothing) Then
+            Me.CrearConexionOperationCompleted = AddressOf Me.OnCrearConexionOperationCompleted
+        End If
+        Me.InvokeAsync("CrearConexion", New Object() {conexion}, Me.CrearConexionOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnCrearConexionOperationCompleted(ByVal arg As Object)
+        If (Not (Me.CrearConexionCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent CrearConexionCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EditarConexion", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub EditarConexion(ByVal conexion As Conexiones)
+        Me.Invoke("EditarConexion", New Object() {conexion})
+    End Sub
+    
+    Public Overloads Sub EditarConexionAsync(ByVal conexion As Conexiones)
+        Me.EditarConexionAsync(conexion, Nothing)
+    End Sub
+    
+    Public Overloads Sub EditarConexionAsync(ByVal conexion As Conexiones, ByVal userState As Object)
+        If (Me.EditarConexionOperationCompleted Is Nothing) Then
+            Me.EditarConexionOperationCompleted = AddressOf Me.OnEditarConexionOperationCompleted
+        End If
+        Me.InvokeAsync("EditarConexion", New Object() {conexion}, Me.EditarConexionOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnEditarConexionOperationCompleted(ByVal arg As Object)
+        If (Not (Me.EditarConexionCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent EditarConexionCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerConexiones", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerConexiones() As Conexiones()
+        Dim results() As Object = Me.Invoke("ObtenerConexiones", New Object(-1) {})
+        Return CType(results(0),Conexiones())
+    End Function
+    
+    Public Overloads Sub ObtenerConexionesAsync()
+        Me.ObtenerConexionesAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerConexionesAsync(ByVal userState As Object)
+        If (Me.ObtenerConexionesOperationCompleted Is Nothing) Then
+            Me.ObtenerConexionesOperationCompleted = AddressOf Me.OnObtenerConexionesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerConexiones", New Object(-1) {}, Me.ObtenerConexionesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerConexionesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerConexionesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerConexionesCompleted(Me, New ObtenerConexionesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Datos", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function Datos() As Dato
+        Dim results() As Object = Me.Invoke("Datos", New Object(-1) {})
+        Return CType(results(0),Dato)
+    End Function
+    
+    Public Overloads Sub DatosAsync()
+        Me.DatosAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub DatosAsync(ByVal userState As Object)
+        If (Me.DatosOperationCompleted Is Nothing) Then
+            Me.DatosOperationCompleted = AddressOf Me.OnDatosOperationCompleted
+        End If
+        Me.InvokeAsync("Datos", New Object(-1) {}, Me.DatosOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnDatosOperationCompleted(ByVal arg As Object)
+        If (Not (Me.DatosCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent DatosCompleted(Me, New DatosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     

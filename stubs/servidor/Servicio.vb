@@ -15,6 +15,8 @@ Public Class Servicio
     ''' <summary>The Valor of each special permission, by Modulo, Usuario and Id.</summary>
     Private Shared ReadOnly valoresEspeciales As New Dictionary(Of String, Boolean)
     Private Shared ReadOnly modulos As New List(Of Modulos)
+    Private Shared ReadOnly reportes As New List(Of Reportes)
+    Private Shared ReadOnly conexiones As New List(Of Conexiones)
     Private Shared ReadOnly ultimasLlaves As New Dictionary(Of String, Integer)
 
     ''' <summary>The next key of a kind of record: 1, 2, 3...</summary>
@@ -193,5 +195,72 @@ Public Class Servicio
     <WebMethod()>
     Public Function ValidaModulo(ByVal nombre As String) As Boolean
         Return Not modulos.Exists(Function(m) m.Nombre = nombre)
+    End Function
+
+    <WebMethod()>
+    Public Sub CrearReporte(ByVal reporte As Reportes)
+        reporte.IdReporte = NuevaLlave("Reporte")
+        For Each parametro As Parametros In If(reporte.Parametros, New Parametros() {})
+            parametro.IdReporte = reporte.IdReporte
+            parametro.IdParametro = NuevaLlave("Parametro")
+        Next
+        reportes.Add(reporte)
+    End Sub
+
+    <WebMethod()>
+    Public Sub EditarReporte(ByVal reporte As Reportes)
+        reportes(Posicion(reportes, Function(r) r.IdReporte = reporte.IdReporte)) = reporte
+    End Sub
+
+    <WebMethod()>
+    Public Function ObtenerReportes() As Reportes()
+        Return reportes.ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerParametros(ByVal idReporte As Integer) As Parametros()
+        Return reportes(Posicion(reportes, Function(r) r.IdReporte = idReporte)).Parametros
+    End Function
+
+    ''' <summary>
+    ''' Stand-in for the report engine: answers the call of the report's StoreProcedure that it
+    ''' would run, each of the report's Parametros given the value at the same place.
+    ''' </summary>
+    <WebMethod()>
+    Public Function EjecutarReporte(ByVal idReporte As Integer, ByVal parametros() As Resultados) As String
+        Dim reporte As Reportes = reportes(Posicion(reportes, Function(r) r.IdReporte = idReporte))
+        Dim llamada = If(reporte.Parametros, New Parametros() {}).Select(
+            Function(p, i)
+                Dim valor As String = parametros(i).Valor
+                Select Case parametros(i).Tipo
+                    Case TiposDato.Texto, TiposDato.Fecha
+                        valor = "'" & valor & "'"
+                    Case TiposDato.Boleano
+                        valor = If(CBool(valor), "1", "0")
+                End Select
+                Return "@" & p.Parametro & "=" & valor
+            End Function)
+        Return (reporte.StoreProcedure & " " & String.Join(", ", llamada)).TrimEnd()
+    End Function
+
+    <WebMethod()>
+    Public Sub CrearConexion(ByVal conexion As Conexiones)
+        conexion.ID = NuevaLlave("Conexion")
+        conexiones.Add(conexion)
+    End Sub
+
+    <WebMethod()>
+    Public Sub EditarConexion(ByVal conexion As Conexiones)
+        conexiones(Posicion(conexiones, Function(c) c.ID = conexion.ID)) = conexion
+    End Sub
+
+    <WebMethod()>
+    Public Function ObtenerConexiones() As Conexiones()
+        Return conexiones.ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function Datos() As Dato
+        Return ArchivoDeDatos.Leer().Dato
     End Function
 End Class
