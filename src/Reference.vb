@@ -88,6 +88,32 @@ Public Class Servicio
     
     Private DatosOperationCompleted As System.Threading.SendOrPostCallback
     
+    Private ObtenerActualizacionesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerActualizacionesV2OperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerActualizacionesV3OperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerActualizacionesHistOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ObtenerRutasActualizacionesOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ActualizacionOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private MarcarDescargadoOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private MarcarInstaladoOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private MarcarErrorOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private MarcarReinstalarOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private MarcarProcesandoOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private QuitarProcesandoOperationCompleted As System.Threading.SendOrPostCallback
+    
+    Private ValidaProcesadoOperationCompleted As System.Threading.SendOrPostCallback
+    
     Public Event EstaActivoCompleted As EstaActivoCompletedEventHandler
     
     Public Event ObtenerLoginCompleted As ObtenerLoginCompletedEventHandler
@@ -155,6 +181,32 @@ Public Class Servicio
     Public Event ObtenerConexionesCompleted As ObtenerConexionesCompletedEventHandler
     
     Public Event DatosCompleted As DatosCompletedEventHandler
+    
+    Public Event ObtenerActualizacionesCompleted As ObtenerActualizacionesCompletedEventHandler
+    
+    Public Event ObtenerActualizacionesV2Completed As ObtenerActualizacionesV2CompletedEventHandler
+    
+    Public Event ObtenerActualizacionesV3Completed As ObtenerActualizacionesV3CompletedEventHandler
+    
+    Public Event ObtenerActualizacionesHistCompleted As ObtenerActualizacionesHistCompletedEventHandler
+    
+    Public Event ObtenerRutasActualizacionesCompleted As ObtenerRutasActualizacionesCompletedEventHandler
+    
+    Public Event ActualizacionCompleted As ActualizacionCompletedEventHandler
+    
+    Public Event MarcarDescargadoCompleted As MarcarDescargadoCompletedEventHandler
+    
+    Public Event MarcarInstaladoCompleted As MarcarInstaladoCompletedEventHandler
+    
+    Public Event MarcarErrorCompleted As MarcarErrorCompletedEventHandler
+    
+    Public Event MarcarReinstalarCompleted As MarcarReinstalarCompletedEventHandler
+    
+    Public Event MarcarProcesandoCompleted As MarcarProcesandoCompletedEventHandler
+    
+    Public Event QuitarProcesandoCompleted As QuitarProcesandoCompletedEventHandler
+    
+    Public Event ValidaProcesadoCompleted As ValidaProcesadoCompletedEventHandler
     
     <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/EstaActivo", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
     Public Function EstaActivo() As Boolean
@@ -956,6 +1008,312 @@ Public Class Servicio
         If (Not (Me.DatosCompletedEvent) Is Nothing) Then
             Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
             RaiseEvent DatosCompleted(Me, New DatosCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerActualizaciones", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerActualizaciones(ByVal equipo As String) As Actualizacion()
+        Dim results() As Object = Me.Invoke("ObtenerActualizaciones", New Object() {equipo})
+        Return CType(results(0),Actualizacion())
+    End Function
+    
+    Public Overloads Sub ObtenerActualizacionesAsync(ByVal equipo As String)
+        Me.ObtenerActualizacionesAsync(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerActualizacionesAsync(ByVal equipo As String, ByVal userState As Object)
+        If (Me.ObtenerActualizacionesOperationCompleted Is Nothing) Then
+            Me.ObtenerActualizacionesOperationCompleted = AddressOf Me.OnObtenerActualizacionesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerActualizaciones", New Object() {equipo}, Me.ObtenerActualizacionesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerActualizacionesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerActualizacionesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerActualizacionesCompleted(Me, New ObtenerActualizacionesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerActualizacionesV2", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerActualizacionesV2(ByVal equipo As String) As Actualizacion()
+        Dim results() As Object = Me.Invoke("ObtenerActualizacionesV2", New Object() {equipo})
+        Return CType(results(0),Actualizacion())
+    End Function
+    
+    Public Overloads Sub ObtenerActualizacionesV2Async(ByVal equipo As String)
+        Me.ObtenerActualizacionesV2Async(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerActualizacionesV2Async(ByVal equipo As String, ByVal userState As Object)
+        If (Me.ObtenerActualizacionesV2OperationCompleted Is Nothing) Then
+            Me.ObtenerActualizacionesV2OperationCompleted = AddressOf Me.OnObtenerActualizacionesV2OperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerActualizacionesV2", New Object() {equipo}, Me.ObtenerActualizacionesV2OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerActualizacionesV2OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerActualizacionesV2CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerActualizacionesV2Completed(Me, New ObtenerActualizacionesV2CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerActualizacionesV3", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerActualizacionesV3(ByVal equipo As String) As Actualizacion()
+        Dim results() As Object = Me.Invoke("ObtenerActualizacionesV3", New Object() {equipo})
+        Return CType(results(0),Actualizacion())
+    End Function
+    
+    Public Overloads Sub ObtenerActualizacionesV3Async(ByVal equipo As String)
+        Me.ObtenerActualizacionesV3Async(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerActualizacionesV3Async(ByVal equipo As String, ByVal userState As Object)
+        If (Me.ObtenerActualizacionesV3OperationCompleted Is Nothing) Then
+            Me.ObtenerActualizacionesV3OperationCompleted = AddressOf Me.OnObtenerActualizacionesV3OperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerActualizacionesV3", New Object() {equipo}, Me.ObtenerActualizacionesV3OperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerActualizacionesV3OperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerActualizacionesV3CompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerActualizacionesV3Completed(Me, New ObtenerActualizacionesV3CompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerActualizacionesHist", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerActualizacionesHist(ByVal equipo As String) As Actualizacion()
+        Dim results() As Object = Me.Invoke("ObtenerActualizacionesHist", New Object() {equipo})
+        Return CType(results(0),Actualizacion())
+    End Function
+    
+    Public Overloads Sub ObtenerActualizacionesHistAsync(ByVal equipo As String)
+        Me.ObtenerActualizacionesHistAsync(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerActualizacionesHistAsync(ByVal equipo As String, ByVal userState As Object)
+        If (Me.ObtenerActualizacionesHistOperationCompleted Is Nothing) Then
+            Me.ObtenerActualizacionesHistOperationCompleted = AddressOf Me.OnObtenerActualizacionesHistOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerActualizacionesHist", New Object() {equipo}, Me.ObtenerActualizacionesHistOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerActualizacionesHistOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerActualizacionesHistCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerActualizacionesHistCompleted(Me, New ObtenerActualizacionesHistCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ObtenerRutasActualizaciones", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ObtenerRutasActualizaciones() As RutasDescarga()
+        Dim results() As Object = Me.Invoke("ObtenerRutasActualizaciones", New Object(-1) {})
+        Return CType(results(0),RutasDescarga())
+    End Function
+    
+    Public Overloads Sub ObtenerRutasActualizacionesAsync()
+        Me.ObtenerRutasActualizacionesAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ObtenerRutasActualizacionesAsync(ByVal userState As Object)
+        If (Me.ObtenerRutasActualizacionesOperationCompleted Is Nothing) Then
+            Me.ObtenerRutasActualizacionesOperationCompleted = AddressOf Me.OnObtenerRutasActualizacionesOperationCompleted
+        End If
+        Me.InvokeAsync("ObtenerRutasActualizaciones", New Object(-1) {}, Me.ObtenerRutasActualizacionesOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnObtenerRutasActualizacionesOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ObtenerRutasActualizacionesCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ObtenerRutasActualizacionesCompleted(Me, New ObtenerRutasActualizacionesCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/Actualizacion", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function Actualizacion() As Actualizaciones
+        Dim results() As Object = Me.Invoke("Actualizacion", New Object(-1) {})
+        Return CType(results(0),Actualizaciones)
+    End Function
+    
+    Public Overloads Sub ActualizacionAsync()
+        Me.ActualizacionAsync(Nothing)
+    End Sub
+    
+    Public Overloads Sub ActualizacionAsync(ByVal userState As Object)
+        If (Me.ActualizacionOperationCompleted Is Nothing) Then
+            Me.ActualizacionOperationCompleted = AddressOf Me.OnActualizacionOperationCompleted
+        End If
+        Me.InvokeAsync("Actualizacion", New Object(-1) {}, Me.ActualizacionOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnActualizacionOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ActualizacionCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ActualizacionCompleted(Me, New ActualizacionCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/MarcarDescargado", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub MarcarDescargado(ByVal equipo As String, ByVal nombre As String)
+        Me.Invoke("MarcarDescargado", New Object() {equipo, nombre})
+    End Sub
+    
+    Public Overloads Sub MarcarDescargadoAsync(ByVal equipo As String, ByVal nombre As String)
+        Me.MarcarDescargadoAsync(equipo, nombre, Nothing)
+    End Sub
+    
+    Public Overloads Sub MarcarDescargadoAsync(ByVal equipo As String, ByVal nombre As String, ByVal userState As Object)
+        If (Me.MarcarDescargadoOperationCompleted Is Nothing) Then
+            Me.MarcarDescargadoOperationCompleted = AddressOf Me.OnMarcarDescargadoOperationCompleted
+        End If
+        Me.InvokeAsync("MarcarDescargado", New Object() {equipo, nombre}, Me.MarcarDescargadoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnMarcarDescargadoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.MarcarDescargadoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent MarcarDescargadoCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/MarcarInstalado", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub MarcarInstalado(ByVal equipo As String, ByVal nombre As String)
+        Me.Invoke("MarcarInstalado", New Object() {equipo, nombre})
+    End Sub
+    
+    Public Overloads Sub MarcarInstaladoAsync(ByVal equipo As String, ByVal nombre As String)
+        Me.MarcarInstaladoAsync(equipo, nombre, Nothing)
+    End Sub
+    
+    Public Overloads Sub MarcarInstaladoAsync(ByVal equipo As String, ByVal nombre As String, ByVal userState As Object)
+        If (Me.MarcarInstaladoOperationCompleted Is Nothing) Then
+            Me.MarcarInstaladoOperationCompleted = AddressOf Me.OnMarcarInstaladoOperationCompleted
+        End If
+        Me.InvokeAsync("MarcarInstalado", New Object() {equipo, nombre}, Me.MarcarInstaladoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnMarcarInstaladoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.MarcarInstaladoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent MarcarInstaladoCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/MarcarError", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub MarcarError(ByVal equipo As String, ByVal nombre As String, ByVal descErrores As String)
+        Me.Invoke("MarcarError", New Object() {equipo, nombre, descErrores})
+    End Sub
+    
+    Public Overloads Sub MarcarErrorAsync(ByVal equipo As String, ByVal nombre As String, ByVal descErrores As String)
+        Me.MarcarErrorAsync(equipo, nombre, descErrores, Nothing)
+    End Sub
+    
+    Public Overloads Sub MarcarErrorAsync(ByVal equipo As String, ByVal nombre As String, ByVal descErrores As String, ByVal userState As Object)
+        If (Me.MarcarErrorOperationCompleted Is Nothing) Then
+            Me.MarcarErrorOperationCompleted = AddressOf Me.OnMarcarErrorOperationCompleted
+        End If
+        Me.InvokeAsync("MarcarError", New Object() {equipo, nombre, descErrores}, Me.MarcarErrorOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnMarcarErrorOperationCompleted(ByVal arg As Object)
+        If (Not (Me.MarcarErrorCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent MarcarErrorCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/MarcarReinstalar", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub MarcarReinstalar(ByVal equipo As String, ByVal nombre As String)
+        Me.Invoke("MarcarReinstalar", New Object() {equipo, nombre})
+    End Sub
+    
+    Public Overloads Sub MarcarReinstalarAsync(ByVal equipo As String, ByVal nombre As String)
+        Me.MarcarReinstalarAsync(equipo, nombre, Nothing)
+    End Sub
+    
+    Public Overloads Sub MarcarReinstalarAsync(ByVal equipo As String, ByVal nombre As String, ByVal userState As Object)
+        If (Me.MarcarReinstalarOperationCompleted Is Nothing) Then
+            Me.MarcarReinstalarOperationCompleted = AddressOf Me.OnMarcarReinstalarOperationCompleted
+        End If
+        Me.InvokeAsync("MarcarReinstalar", New Object() {equipo, nombre}, Me.MarcarReinstalarOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnMarcarReinstalarOperationCompleted(ByVal arg As Object)
+        If (Not (Me.MarcarReinstalarCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent MarcarReinstalarCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/MarcarProcesando", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub MarcarProcesando(ByVal equipo As String)
+        Me.Invoke("MarcarProcesando", New Object() {equipo})
+    End Sub
+    
+    Public Overloads Sub MarcarProcesandoAsync(ByVal equipo As String)
+        Me.MarcarProcesandoAsync(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub MarcarProcesandoAsync(ByVal equipo As String, ByVal userState As Object)
+        If (Me.MarcarProcesandoOperationCompleted Is Nothing) Then
+            Me.MarcarProcesandoOperationCompleted = AddressOf Me.OnMarcarProcesandoOperationCompleted
+        End If
+        Me.InvokeAsync("MarcarProcesando", New Object() {equipo}, Me.MarcarProcesandoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnMarcarProcesandoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.MarcarProcesandoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent MarcarProcesandoCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/QuitarProcesando", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Sub QuitarProcesando(ByVal equipo As String)
+        Me.Invoke("QuitarProcesando", New Object() {equipo})
+    End Sub
+    
+    Public Overloads Sub QuitarProcesandoAsync(ByVal equipo As String)
+        Me.QuitarProcesandoAsync(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub QuitarProcesandoAsync(ByVal equipo As String, ByVal userState As Object)
+        If (Me.QuitarProcesandoOperationCompleted Is Nothing) Then
+            Me.QuitarProcesandoOperationCompleted = AddressOf Me.OnQuitarProcesandoOperationCompleted
+        End If
+        Me.InvokeAsync("QuitarProcesando", New Object() {equipo}, Me.QuitarProcesandoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnQuitarProcesandoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.QuitarProcesandoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent QuitarProcesandoCompleted(Me, New System.ComponentModel.AsyncCompletedEventArgs(invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
+        End If
+    End Sub
+    
+    <System.Web.Services.Protocols.SoapDocumentMethodAttribute("http://tempuri.org/ValidaProcesado", RequestNamespace:="http://tempuri.org/", ResponseNamespace:="http://tempuri.org/", Use:=System.Web.Services.Description.SoapBindingUse.Literal, ParameterStyle:=System.Web.Services.Protocols.SoapParameterStyle.Wrapped)>  _
+    Public Function ValidaProcesado(ByVal equipo As String) As Boolean
+        Dim results() As Object = Me.Invoke("ValidaProcesado", New Object() {equipo})
+        Return CType(results(0),Boolean)
+    End Function
+    
+    Public Overloads Sub ValidaProcesadoAsync(ByVal equipo As String)
+        Me.ValidaProcesadoAsync(equipo, Nothing)
+    End Sub
+    
+    Public Overloads Sub ValidaProcesadoAsync(ByVal equipo As String, ByVal userState As Object)
+        If (Me.ValidaProcesadoOperationCompleted Is Nothing) Then
+            Me.ValidaProcesadoOperationCompleted = AddressOf Me.OnValidaProcesadoOperationCompleted
+        End If
+        Me.InvokeAsync("ValidaProcesado", New Object() {equipo}, Me.ValidaProcesadoOperationCompleted, userState)
+    End Sub
+    
+    Private Sub OnValidaProcesadoOperationCompleted(ByVal arg As Object)
+        If (Not (Me.ValidaProcesadoCompletedEvent) Is Nothing) Then
+            Dim invokeArgs As System.Web.Services.Protocols.InvokeCompletedEventArgs = CType(arg,System.Web.Services.Protocols.InvokeCompletedEventArgs)
+            RaiseEvent ValidaProcesadoCompleted(Me, New ValidaProcesadoCompletedEventArgs(invokeArgs.Results, invokeArgs.Error, invokeArgs.Cancelled, invokeArgs.UserState))
         End If
     End Sub
     

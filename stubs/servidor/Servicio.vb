@@ -17,6 +17,9 @@ Public Class Servicio
     Private Shared ReadOnly modulos As New List(Of Modulos)
     Private Shared ReadOnly reportes As New List(Of Reportes)
     Private Shared ReadOnly conexiones As New List(Of Conexiones)
+    ''' <summary>Each machine's own copy of the file's updates, whose flags the marks change.</summary>
+    Private Shared ReadOnly equipos As New Dictionary(Of String, List(Of Actualizacion))
+    Private Shared ReadOnly procesando As New HashSet(Of String)
     Private Shared ReadOnly ultimasLlaves As New Dictionary(Of String, Integer)
 
     ''' <summary>The next key of a kind of record: 1, 2, 3...</summary>
@@ -262,5 +265,89 @@ Public Class Servicio
     <WebMethod()>
     Public Function Datos() As Dato
         Return ArchivoDeDatos.Leer().Dato
+    End Function
+
+    Private Shared Function DelEquipo(ByVal equipo As String) As List(Of Actualizacion)
+        If Not equipos.ContainsKey(equipo) Then equipos(equipo) = ArchivoDeDatos.Leer().Catalogo.ToList()
+        Return equipos(equipo)
+    End Function
+
+    ''' <summary>That machine's copy of the update; an update the file does not hold throws.</summary>
+    Private Shared Function DelEquipo(ByVal equipo As String, ByVal nombre As String) As Actualizacion
+        Dim lista As List(Of Actualizacion) = DelEquipo(equipo)
+        Return lista(Posicion(lista, Function(a) a.Nombre = nombre))
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerActualizaciones(ByVal equipo As String) As Actualizacion()
+        Return DelEquipo(equipo).FindAll(Function(a) Not a.Instalado).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerActualizacionesV2(ByVal equipo As String) As Actualizacion()
+        Return ObtenerActualizaciones(equipo)
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerActualizacionesV3(ByVal equipo As String) As Actualizacion()
+        Return ObtenerActualizaciones(equipo)
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerActualizacionesHist(ByVal equipo As String) As Actualizacion()
+        Return DelEquipo(equipo).ToArray()
+    End Function
+
+    <WebMethod()>
+    Public Function ObtenerRutasActualizaciones() As RutasDescarga()
+        Return ArchivoDeDatos.Leer().Rutas
+    End Function
+
+    <WebMethod()>
+    Public Function Actualizacion() As Actualizaciones
+        Return ArchivoDeDatos.Leer().Actual
+    End Function
+
+    <WebMethod()>
+    Public Sub MarcarDescargado(ByVal equipo As String, ByVal nombre As String)
+        DelEquipo(equipo, nombre).Descargado = True
+    End Sub
+
+    <WebMethod()>
+    Public Sub MarcarInstalado(ByVal equipo As String, ByVal nombre As String)
+        DelEquipo(equipo, nombre).Instalado = True
+    End Sub
+
+    <WebMethod()>
+    Public Sub MarcarError(ByVal equipo As String, ByVal nombre As String, ByVal descErrores As String)
+        With DelEquipo(equipo, nombre)
+            .Errores = True
+            .DescErrores = descErrores
+        End With
+    End Sub
+
+    <WebMethod()>
+    Public Sub MarcarReinstalar(ByVal equipo As String, ByVal nombre As String)
+        With DelEquipo(equipo, nombre)
+            .Descargado = False
+            .Instalado = False
+            .Errores = False
+            .DescErrores = Nothing
+        End With
+    End Sub
+
+    <WebMethod()>
+    Public Sub MarcarProcesando(ByVal equipo As String)
+        procesando.Add(equipo)
+    End Sub
+
+    <WebMethod()>
+    Public Sub QuitarProcesando(ByVal equipo As String)
+        procesando.Remove(equipo)
+    End Sub
+
+    <WebMethod()>
+    Public Function ValidaProcesado(ByVal equipo As String) As Boolean
+        Return procesando.Contains(equipo)
     End Function
 End Class
