@@ -4,12 +4,13 @@ Imports Xunit
 
 <Collection("Servidor")>
 Public Class ActualizacionesTests
-    Private ReadOnly servicio As Servicio
+    Inherits PruebaConServidor
+
     ' A machine of its own for each test.
-    Private ReadOnly equipo As String = "PC-" & Guid.NewGuid().ToString("N").Substring(0, 8)
+    Private ReadOnly equipo As String = "PC-" & clave
 
     Public Sub New(ByVal servidor As Servidor)
-        servicio = servidor.Cliente()
+        MyBase.New(servidor)
     End Sub
 
     <Fact>

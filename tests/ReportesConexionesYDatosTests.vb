@@ -3,12 +3,10 @@ Imports Xunit
 
 <Collection("Servidor")>
 Public Class ReportesConexionesYDatosTests
-    Private ReadOnly servicio As Servicio
-    ' Unique in the run, so that the tests do not see each other's records.
-    Private ReadOnly clave As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+    Inherits PruebaConServidor
 
     Public Sub New(ByVal servidor As Servidor)
-        servicio = servidor.Cliente()
+        MyBase.New(servidor)
     End Sub
 
     <Fact>

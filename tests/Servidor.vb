@@ -50,3 +50,16 @@ End Class
 Public Class ColeccionServidor
     Implements ICollectionFixture(Of Servidor)
 End Class
+
+''' <summary>
+''' A test class with a client of the shared stand-in, and a text unique to each test, so that
+''' the tests do not see each other's records.
+''' </summary>
+Public MustInherit Class PruebaConServidor
+    Protected ReadOnly servicio As Servicio
+    Protected ReadOnly clave As String = Guid.NewGuid().ToString("N").Substring(0, 8)
+
+    Protected Sub New(ByVal servidor As Servidor)
+        servicio = servidor.Cliente()
+    End Sub
+End Class

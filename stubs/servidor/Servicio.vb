@@ -51,6 +51,7 @@ Public Class Servicio
         Return usuarios.Find(Function(u) u.Activo AndAlso u.Usuario1 = usuario AndAlso u.Password = password)
     End Function
 
+    ''' <summary>Stand-in for the domain sign-in: the service's own users stand for the domain's.</summary>
     <WebMethod()>
     Public Function AutentificarDominioLogin(ByVal usuario As String, ByVal password As String, ByVal dominio As String) As Boolean
         Return ObtenerLogin(usuario, password) IsNot Nothing
