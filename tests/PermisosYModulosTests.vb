@@ -20,11 +20,13 @@ Public Class PermisosYModulosTests
         servicio.Actualiza_Permisos({
             New Permiso With {.TipoPermiso = 1, .LlaveObjeto = llaveRol, .LlaveModulo = llaves(0), .PermiteVer = 1},
             New Permiso With {.TipoPermiso = 1, .LlaveObjeto = llaveRol, .LlaveModulo = llaves(1), .PermiteVer = 1}})
+        Dim llavesPermisos() As Integer = servicio.ObtenerPermisos(1, llaveRol).Select(Function(p) p.LlavePermiso).ToArray()
         servicio.Actualiza_Permisos({New Permiso With {.TipoPermiso = 1, .LlaveObjeto = llaveRol, .LlaveModulo = llaves(1), .PermiteEliminar = 1}})
         Dim leidos() As Permiso = servicio.ObtenerPermisos(1, llaveRol)
         Assert.Equal({"Altas" & clave, "Bajas" & clave}, leidos.Select(Function(p) p.NombreModulo))
         Assert.Equal({1, 0}, leidos.Select(Function(p) p.PermiteVer))
         Assert.Equal(1, leidos(1).PermiteEliminar)
+        Assert.Equal(llavesPermisos, leidos.Select(Function(p) p.LlavePermiso))
         Assert.Empty(servicio.ObtenerPermisos(2, llaveRol))
     End Sub
 

@@ -24,11 +24,11 @@ Public Class ReportesConexionesYDatosTests
         Assert.Equal(12, servicio.ObtenerReportes().Single(Function(r) r.IdReporte = reporte.IdReporte).Tamaño)
         Assert.Equal({"Zona", "Desde", "Cliente", "Activos"}, servicio.ObtenerParametros(reporte.IdReporte).Select(Function(p) p.Parametro))
         Dim llamada As String = servicio.EjecutarReporte(reporte.IdReporte, {
-            New Resultados With {.Valor = "Norte", .Tipo = TiposDato.Texto},
+            New Resultados With {.Valor = "O'Higgins", .Tipo = TiposDato.Texto},
             New Resultados With {.Valor = "2026-01-31", .Tipo = TiposDato.Fecha},
             New Resultados With {.Valor = "5", .Tipo = TiposDato.Numerico},
             New Resultados With {.Valor = "True", .Tipo = TiposDato.Boleano}})
-        Assert.Equal("sp_Ventas @Zona='Norte', @Desde='2026-01-31', @Cliente=5, @Activos=1", llamada)
+        Assert.Equal("sp_Ventas @Zona='O''Higgins', @Desde='2026-01-31', @Cliente=5, @Activos=1", llamada)
     End Sub
 
     <Fact>

@@ -126,6 +126,7 @@ Public Class Servicio
         For Each nuevo As Permiso In permisos
             Dim i As Integer = Servicio.permisos.FindIndex(Function(p) p.TipoPermiso = nuevo.TipoPermiso AndAlso p.LlaveObjeto = nuevo.LlaveObjeto AndAlso p.LlaveModulo = nuevo.LlaveModulo)
             If i >= 0 Then
+                nuevo.LlavePermiso = Servicio.permisos(i).LlavePermiso
                 Servicio.permisos(i) = nuevo
             Else
                 nuevo.LlavePermiso = NuevaLlave("Permiso")
@@ -238,7 +239,7 @@ Public Class Servicio
                 Dim valor As String = parametros(i).Valor
                 Select Case parametros(i).Tipo
                     Case TiposDato.Texto, TiposDato.Fecha
-                        valor = "'" & valor & "'"
+                        valor = "'" & Replace(valor, "'", "''") & "'"
                     Case TiposDato.Boleano
                         valor = If(CBool(valor), "1", "0")
                 End Select
